@@ -1,0 +1,78 @@
+' STAND-IN: the DP-DS820 printer itself (a device this host lacks). One simulated printer whose
+' state lives in this process's memory; the status library faces (DS820Stat, Module2,
+' Cx2APIWrapper) read and write it. A port the printer install registered (USB001) opens.
+Imports Microsoft.Win32
+
+Public NotInheritable Class SimulatedPrinter
+    Public Const IdleStatus As Integer = &H10001
+
+    Public Shared Firmware As String = "DS820 01.20"
+    Public Shared ProductName As String = "DP-DS820"
+    Public Shared SerialNo As String = "DS8200012345"
+    Public Shared Status As Integer = IdleStatus
+    Public Shared ResolutionH As Integer = 300
+    Public Shared ResolutionV As Integer = 300
+    Public Shared MediaCode As Integer = 510
+    Public Shared MediaClass As Integer = 1
+    Public Shared MediaCounter As Integer = 120
+    Public Shared MediaCounterH As Integer = 60
+    Public Shared InitialMediaCount As Integer = 200
+    Public Shared MediaColorOffset As Integer = &HA0A0A0A
+    Public Shared MediaLotNo As String = "ML20261201"
+    Public Shared RfidReserve As String = "0000000000000000"
+    Public Shared CounterL As Integer = 5230, CounterA As Integer = 310, CounterB As Integer = 42
+    Public Shared CounterP As Integer = 0, CounterM As Integer = 17, CounterMatte As Integer = 8
+    Public Shared FreeBuffer As Integer = 2, PQTY As Integer = 0, PanoramaPrintable As Integer = 1
+    Public Shared UsbSerialEnable As Integer = 0, CutterMode As Integer = 0, StandbyTime As Integer = 5
+    Public Shared EndKeepMode As Integer = 0, OvercoatFinish As Integer = 0, PrintSpeed As Integer = 0
+    Public Shared FullCutter() As Integer = {0, 0, 0, 0, 0, 0, 0}
+    Public Shared ColorDataVersion As String = "CD820-0100"
+    Public Shared ColorDataChecksum As String = "5A3C"
+    Public Shared GammaTable() As Byte = Nothing
+    Public Shared SensorInfo As String = "TMP1+025,TMP2+024,VD33125,VD50250,VD50251,VD50249,VD50200,VD50201,VD50202,VD50203,VD50204,HVD0124,HUM+050,COL+512,COL+498,COL+505,"
+
+    Private Shared ReadOnly Ports As New List(Of String)
+
+    ''' <summary>Ports the printer install recorded in the spooler's registry entries.</summary>
+    Private Shared Function InstalledPort(ByVal port As String) As Boolean
+        Dim printers As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Print\Printers")
+        If printers Is Nothing OrElse port = "" Then Return False
+        For Each name As String In printers.GetSubKeyNames()
+            Dim key As RegistryKey = printers.OpenSubKey(name)
+            If key IsNot Nothing AndAlso String.Equals(CStr(key.GetValue("Port", "")), port, StringComparison.OrdinalIgnoreCase) Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>A handle (0 or more) for an installed port, -1 for any other name.</summary>
+    Public Shared Function Open(ByVal port As String) As Integer
+        If port Is Nothing OrElse Not InstalledPort(port) Then Return -1
+        If Not Ports.Contains(port) Then Ports.Add(port)
+        Return Ports.IndexOf(port)
+    End Function
+
+    Public Shared Function Valid(ByVal handle As Integer) As Boolean
+        Return handle >= 0 AndAlso handle < Ports.Count
+    End Function
+
+    ''' <summary>Writes a reply into the head of the caller's buffer and returns its length.</summary>
+    Public Shared Function Reply(ByRef buffer As String, ByVal text As String) As Integer
+        If buffer Is Nothing OrElse buffer.Length < text.Length Then
+            buffer = text
+        Else
+            buffer = text & buffer.Substring(text.Length)
+        End If
+        Return text.Length
+    End Function
+
+    ''' <summary>The 16-bit sum of the gamma table's data bytes (after its 8-byte header).</summary>
+    Public Shared Function GammaChecksum() As Integer
+        Dim sum As Integer = 0
+        If GammaTable IsNot Nothing Then
+            For i As Integer = 8 To GammaTable.Length - 1
+                sum = (sum + GammaTable(i)) And &HFFFF
+            Next
+        End If
+        Return sum
+    End Function
+End Class

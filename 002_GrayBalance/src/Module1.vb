@@ -140,11 +140,11 @@ Module Module1
         If strOrg.IndexOf(":") <> -1 Then       ' absolute path
             strFilePath = strOrg
         ElseIf defaultDir.Length = 0 Then       ' relative path
-            strFilePath = My.Application.Info.DirectoryPath & "\" & strOrg
+            strFilePath = My.Application.Info.DirectoryPath & Path.DirectorySeparatorChar & strOrg
         Else
             ' Only one location is tried. With a non-empty defaultDir the file must be in that
             ' subfolder of the executable's folder.
-            strFilePath = My.Application.Info.DirectoryPath & "\" & defaultDir & "\" & strOrg
+            strFilePath = Path.Combine(My.Application.Info.DirectoryPath, defaultDir, strOrg)
         End If
 
         ' On False, strFilePath still holds the path that was checked.

@@ -18,7 +18,7 @@ Public Module DS820Stat
     End Function
 
     Public Function GetStatus(ByVal h As Integer) As Integer
-        If SimulatedPrinter.Valid(h) Then Return SimulatedPrinter.Status
+        If SimulatedPrinter.Valid(h) Then Return SimulatedPrinter.CurrentStatus()
         Return Integer.MinValue
     End Function
 

@@ -5,7 +5,7 @@
 Imports System.IO
 
 Public NotInheritable Class PrinterDriver
-    Public Const SpoolFolder As String = "/var/spool/dp-ds820"
+    Public Const SpoolFolder As String = SimulatedPrinter.SpoolFolder
     Public Shared ReadOnly Settings As New Dictionary(Of String, Dictionary(Of String, Integer))
 
     Public Shared Sub SetPrivateSettings(ByVal printerName As String, ByVal values As Dictionary(Of String, Integer))

@@ -5,6 +5,10 @@ Imports Microsoft.Win32
 
 Public NotInheritable Class SimulatedPrinter
     Public Const IdleStatus As Integer = &H10001
+    Public Const PrintingStatus As Integer = &H10002
+    Public Const SpoolFolder As String = "/var/spool/dp-ds820"
+    ''' <summary>How long the printer reports Printing after a job has reached it.</summary>
+    Public Shared PrintSeconds As Double = 3
 
     Public Shared Firmware As String = "DS820 01.20"
     Public Shared ProductName As String = "DP-DS820"
@@ -26,12 +30,15 @@ Public NotInheritable Class SimulatedPrinter
     Public Shared UsbSerialEnable As Integer = 0, CutterMode As Integer = 0, StandbyTime As Integer = 5
     Public Shared EndKeepMode As Integer = 0, OvercoatFinish As Integer = 0, PrintSpeed As Integer = 0
     Public Shared FullCutter() As Integer = {0, 0, 0, 0, 0, 0, 0}
+    Public Shared PanoramaStart As Boolean = False, PanoramaOverlap As Single = 0
+    Public Shared Temperature As Single = 25, Humidity As Single = 50
     Public Shared ColorDataVersion As String = "CD820-0100"
     Public Shared ColorDataChecksum As String = "5A3C"
     Public Shared GammaTable() As Byte = Nothing
     Public Shared SensorInfo As String = "TMP1+025,TMP2+024,VD33125,VD50250,VD50251,VD50249,VD50200,VD50201,VD50202,VD50203,VD50204,HVD0124,HUM+050,COL+512,COL+498,COL+505,"
 
     Private Shared ReadOnly Ports As New List(Of String)
+    Private Shared OpenedAt As DateTime = DateTime.MaxValue
 
     ''' <summary>Ports the printer install recorded in the spooler's registry entries.</summary>
     Private Shared Function InstalledPort(ByVal port As String) As Boolean
@@ -48,11 +55,27 @@ Public NotInheritable Class SimulatedPrinter
     Public Shared Function Open(ByVal port As String) As Integer
         If port Is Nothing OrElse Not InstalledPort(port) Then Return -1
         If Not Ports.Contains(port) Then Ports.Add(port)
+        If OpenedAt = DateTime.MaxValue Then OpenedAt = DateTime.Now
         Return Ports.IndexOf(port)
     End Function
 
     Public Shared Function Valid(ByVal handle As Integer) As Boolean
         Return handle >= 0 AndAlso handle < Ports.Count
+    End Function
+
+    ''' <summary>
+    ''' The status as the printer reports it: Printing for PrintSeconds after a job sent since the
+    ''' first port was opened has landed in the queues' output folder, else Status.
+    ''' </summary>
+    Public Shared Function CurrentStatus() As Integer
+        If Status = IdleStatus AndAlso IO.Directory.Exists(SpoolFolder) Then
+            Dim jobs As String() = IO.Directory.GetFiles(SpoolFolder, "*.ps")
+            If jobs.Length > 0 Then
+                Dim last As DateTime = jobs.Max(Function(f) IO.File.GetLastWriteTime(f))
+                If last >= OpenedAt AndAlso DateTime.Now < last.AddSeconds(PrintSeconds) Then Return PrintingStatus
+            End If
+        End If
+        Return Status
     End Function
 
     ''' <summary>Writes a reply into the head of the caller's buffer and returns its length.</summary>

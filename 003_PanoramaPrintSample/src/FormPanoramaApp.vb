@@ -88,7 +88,9 @@ Public Class FormPanoramaApp
             If regload Then icctblfile = skey.GetValue("ICCTblFile820_SD")
             If IsNothing(icctblfile) Then icctblfile = defpath2
         End If
-        skey.Close()
+        ' Flushed, not closed: Mono's registry drops every open handle on the key when one is
+        ' closed, and LoadReg still reads through its own.
+        skey.Flush()
 
         Return icctblfile
     End Function
@@ -683,7 +685,7 @@ Public Class FormPanoramaApp
                 Me.sBmpSrc.Dispose()
                 Me.sBmpSrc = Nothing
             End If
-            bmpLoad = Image.FromFile(Me.TextBox_SrcImgFilename.Text)
+            bmpLoad = Image.FromFile(Me.TextBox_SrcImgFilename.Text.Replace("\"c, Path.DirectorySeparatorChar))
             bmpClip.X = 0
             bmpClip.Y = 0
             ' The width is trimmed down to a multiple of 4, for example 1923 → 1920. The trim

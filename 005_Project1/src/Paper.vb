@@ -47,6 +47,37 @@ Module Paper
         Return 0
     End Function
 
+    ''' <summary>The driver paper ID of the named paper, or -1 where the printer lacks it.</summary>
+    Private Function PaperOrNone(ByVal name As String) As Integer
+        Dim id As Integer = getPaperID(name)
+        Return If(id = 0, -1, id)
+    End Function
+
+    ''' <summary>The driver files 6x8 prints under its A5 ID.</summary>
+    Public ReadOnly Property PAPER_A5 As Integer
+        Get
+            Return PaperOrNone("(6x8)")
+        End Get
+    End Property
+
+    Public ReadOnly Property PAPER_8x10 As Integer
+        Get
+            Return PaperOrNone("(8x10)")
+        End Get
+    End Property
+
+    Public ReadOnly Property PAPER_8x12 As Integer
+        Get
+            Return PaperOrNone("(8x12)")
+        End Get
+    End Property
+
+    Public ReadOnly Property PAPER_A4 As Integer
+        Get
+            Return PaperOrNone("(A4)")
+        End Get
+    End Property
+
     ''' <summary>The printer's PaperSize whose driver paper ID is paperId, or Nothing.</summary>
     Public Function FindPaperSize(ByVal settings As PrinterSettings, ByVal paperId As Integer) As PaperSize
         Dim i As Integer = 0

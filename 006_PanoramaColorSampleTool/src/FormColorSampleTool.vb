@@ -653,7 +653,7 @@ Public Class FormColorSampleTool
         Try
             ' Any load or format failure leaves sBmpSrc as Nothing. The preview is cleared and
             ' processing is disabled.
-            bmpRead = DirectCast(Bitmap.FromFile(Me.TextBox_SrcImgFilename.Text), Bitmap)
+            bmpRead = DirectCast(Bitmap.FromFile(Me.TextBox_SrcImgFilename.Text.Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
 
             rect.X = 0
             rect.Y = 0

@@ -57,3 +57,40 @@ Public Module TestHost
         End Using
     End Function
 End Module
+
+''' <summary>
+''' Answers the modal dialogs a job opens, from the dialog's own message loop: each message box's
+''' text is kept in Messages and the box answered with the button named in Answer (closed when
+''' there is none), and every other open form is handed to OnForm (e.g. to press a dialog's OK).
+''' </summary>
+Public Class DialogAnswerer
+    Implements IDisposable
+
+    Private WithEvents Poll As New Timer With {.Interval = 50}
+    Private ReadOnly Handled As New HashSet(Of Form)
+    Public ReadOnly Messages As New List(Of String)
+    Public Answer As String = ""
+    Public OnForm As Action(Of Form)
+
+    Public Sub New(Optional ByVal onForm As Action(Of Form) = Nothing)
+        Me.OnForm = onForm
+        Poll.Start()
+    End Sub
+
+    Private Sub Poll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Poll.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                If Not Handled.Add(f) Then Continue For
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                Dim button As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+                If button IsNot Nothing Then button.PerformClick() Else f.Close()
+            ElseIf OnForm IsNot Nothing AndAlso f.Visible Then
+                OnForm(f)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Poll.Dispose()
+    End Sub
+End Class

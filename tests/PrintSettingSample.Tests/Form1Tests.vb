@@ -20,6 +20,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TimerShowsPrinterStatus()
+        WaitPrinterIdle()
         RaiseHandler(form, "Timer1_Tick")
         Assert.Equal("Idle", form.txtPrinterStatus.Text)
         Assert.Equal(Str(SimulatedPrinter.MediaCounter), form.txtMediaCounter.Text)

@@ -40,6 +40,14 @@ Public Module TestHost
                      Select(Function(f) File.ReadAllText(f)).ToList()
     End Function
 
+    ''' <summary>Waits (at most 10 s) until the simulated printer has finished printing the last job.</summary>
+    Public Sub WaitPrinterIdle()
+        Dim deadline As DateTime = DateTime.Now.AddSeconds(10)
+        While SimulatedPrinter.CurrentStatus() = SimulatedPrinter.PrintingStatus AndAlso DateTime.Now < deadline
+            Threading.Thread.Sleep(200)
+        End While
+    End Sub
+
     ''' <summary>The page size, in points, that a job's PostScript declares (e.g. "576 360").</summary>
     Public Function JobMedia(ByVal job As String) As String
         Dim line As String = job.Split({vbLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("%%DocumentMedia:"))

@@ -254,4 +254,62 @@ Public Module DS820Stat
     Public Function GetGammaTableChecksum(ByVal h As Integer, ByRef buffer As String) As Integer
         Return Text(h, buffer, SimulatedPrinter.GammaChecksum().ToString("X4"))
     End Function
+    ' The Cv-named calls of the maintenance tool: the same calls under the names it uses.
+    Public Function CvInitialize(ByVal portName As String) As Integer
+        Return PortInitialize(portName)
+    End Function
+
+    ''' <summary>Ties the printer name to the opened handle; 1 on success, 0 for a handle not given.</summary>
+    Public Function RegisterPrinterName(ByVal h As Integer, ByVal printerName As String) As Integer
+        If Not SimulatedPrinter.Valid(h) OrElse String.IsNullOrEmpty(printerName) Then Return 0
+        Return 1
+    End Function
+
+    Public Function CvGetStatus(ByVal h As Integer) As Integer
+        Return GetStatus(h)
+    End Function
+
+    Public Function CvGetResolutionH(ByVal h As Integer) As Integer
+        Return GetResolutionH(h)
+    End Function
+
+    Public Function CvGetResolutionV(ByVal h As Integer) As Integer
+        Return GetResolutionV(h)
+    End Function
+
+    Public Function CvGetCounterL(ByVal h As Integer) As Integer
+        Return GetCounterL(h)
+    End Function
+
+    Public Function CvGetCounterA(ByVal h As Integer) As Integer
+        Return GetCounterA(h)
+    End Function
+
+    Public Function CvGetCounterB(ByVal h As Integer) As Integer
+        Return GetCounterB(h)
+    End Function
+
+    Public Function CvSetClearCounterA(ByVal h As Integer) As Boolean
+        Return SetClearCounterA(h)
+    End Function
+
+    Public Function CvSetClearCounterB(ByVal h As Integer) As Boolean
+        Return SetClearCounterB(h)
+    End Function
+
+    Public Function CvGetMedia(ByVal h As Integer, ByRef buffer As String) As Integer
+        Return GetMedia(h, buffer)
+    End Function
+
+    Public Function CvGetMediaCounter(ByVal h As Integer) As Integer
+        Return GetMediaCounter(h)
+    End Function
+
+    Public Function CvGetMediaLotNo(ByVal h As Integer, ByRef buffer As String) As Integer
+        Return GetMediaLotNo(h, buffer)
+    End Function
+
+    Public Function CvGetMediaColorOffset(ByVal h As Integer) As Integer
+        Return GetMediaColorOffset(h)
+    End Function
 End Module

@@ -32,10 +32,34 @@ Public NotInheritable Class SimulatedPrinter
     Public Shared FullCutter() As Integer = {0, 0, 0, 0, 0, 0, 0}
     Public Shared PanoramaStart As Boolean = False, PanoramaOverlap As Single = 0
     Public Shared Temperature As Single = 25, Humidity As Single = 50
+    ''' <summary>The handle the maintenance commands (Module2) talk through, set by RegisterPrinterName.</summary>
+    Public Shared Registered As Integer = -1
+    ''' <summary>Maintenance values by command name (head data, adjustments, ranks, modes).</summary>
+    Public Shared ReadOnly Maintenance As New Dictionary(Of String, String) From {
+        {"HeadRank", "4000"}, {"HeatRank", "0"}, {"HeadLotNo", "HL2026A"}, {"HeadSerial", "HS0001234"},
+        {"HeadResistance", "3250"}, {"HeadResistanceRank", "12"}, {"HElementNum", "2560"}, {"HeadInfoVersion", "1"},
+        {"PrintPosAdj", "0"}, {"CutPosAdj", "0"}, {"PanelPos", "0"}, {"HeadCounter", "4120"}, {"SystemTime", ""},
+        {"MotorCorrect", "-12"}, {"GateTime", "100"}, {"GainR", "1A3C"}, {"GainG", "1B40"}, {"GainB", "1C44"}}
+    ''' <summary>Data tables written from files (motor, dot resistance, head and distortion correction), in blocks.</summary>
+    Public Shared ReadOnly Tables As New Dictionary(Of String, List(Of Byte()))
+    ''' <summary>Colour (CWD) data by buffer (0 300 dpi, 1 600 dpi, 2 slow, 3 reserve) and media (1 SD, 2 HQL, 3 PP): version and checksum.</summary>
+    Public Shared ReadOnly Cwd As New Dictionary(Of String, String())
+    ''' <summary>Firmware written through the flash-rewrite step, and whether that step is open.</summary>
+    Public Shared FirmwareImage() As Byte = Nothing, FlashMode As Boolean = False
+    ''' <summary>Result reads left that still answer "busy" after an adjustment was started.</summary>
+    Public Shared AdjustBusyReads As Integer = 0
     Public Shared ColorDataVersion As String = "CD820-0100"
     Public Shared ColorDataChecksum As String = "5A3C"
     Public Shared GammaTable() As Byte = Nothing
-    Public Shared SensorInfo As String = "TMP1+025,TMP2+024,VD33125,VD50250,VD50251,VD50249,VD50200,VD50201,VD50202,VD50203,VD50204,HVD0124,HUM+050,COL+512,COL+498,COL+505,"
+    ''' <summary>
+    ''' Sixteen 9-character fields, a 4-letter tag, the 3-digit AD count and ", ": head and media
+    ''' temperature (25 C), paper mark, ribbon L/C/R, paper size, notch, jam, end, empty, head
+    ''' voltage (24 V), humidity (50 %) and the colour sensor's R, G, B levels.
+    ''' </summary>
+    Public Shared SensorInfo As String = "HTMP512, MTMP512, MARK310, RBNL512, RBNC512, RBNR512, PSIZ400, NOTC400, JAM 100, PEND700, EMPT700, HVOL818, HUMI481, COLR512, COLG498, COLB505, "
+    Public Shared Function PortOf(ByVal handle As Integer) As String
+        Return If(Valid(handle), Ports(handle), "")
+    End Function
 
     Private Shared ReadOnly Ports As New List(Of String)
     Private Shared OpenedAt As DateTime = DateTime.MaxValue

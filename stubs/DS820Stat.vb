@@ -262,6 +262,7 @@ Public Module DS820Stat
     ''' <summary>Ties the printer name to the opened handle; 1 on success, 0 for a handle not given.</summary>
     Public Function RegisterPrinterName(ByVal h As Integer, ByVal printerName As String) As Integer
         If Not SimulatedPrinter.Valid(h) OrElse String.IsNullOrEmpty(printerName) Then Return 0
+        SimulatedPrinter.Registered = h
         Return 1
     End Function
 

@@ -196,7 +196,7 @@ HandleError:
         CuttingPos = NumericUpDownCuttingPos.Value
         If CuttingPos > 10 Then CuttingPos = 10
         If CuttingPos < -10 Then CuttingPos = -10
-        NumericUpDownPrintPos.Value = New Decimal(PrintPos)
+        NumericUpDownCuttingPos.Value = New Decimal(CuttingPos)
     End Sub
 	
 	

@@ -46,7 +46,7 @@ Partial Public Class frmPrinterLog_DS820
     ''' This holds the CSV output for the monitor run, separate from the log file saved by
     ''' Button_SaveLogFile.
     ''' </summary>
-    Private csvMonLogFile As CSVFileIO
+    Private csvMonLogFile As New CSVFileIO
 
     ''' <summary>
     ''' These hold the monitor settings, stored when a run is configured. They keep their last

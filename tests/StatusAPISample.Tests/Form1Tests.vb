@@ -30,7 +30,7 @@ Public Class Form1Tests
         Assert.StartsWith("GetMedia() value: 510", Click(form.btnGetMedia))
         Assert.Equal("GetSerialNo() value: " & SimulatedPrinter.SerialNo, Click(form.btnGetSerialNo))
         Assert.Equal("GetPanoramaPrintable() value:  1", Click(form.btnGetPanoramaPrintable))
-        Assert.StartsWith("GetSensorInfo() value: TMP", Click(form.btnGetSensorInfo))
+        Assert.Equal("GetSensorInfo() value: " & SimulatedPrinter.SensorInfo, Click(form.btnGetSensorInfo))
     End Sub
 
     <Fact>

@@ -147,26 +147,32 @@ Public Module DS820Stat
 
     Public Function SetColorDataClear(ByVal h As Integer) As Boolean
         If Not SimulatedPrinter.Valid(h) Then Return False
-        SimulatedPrinter.ColorDataVersion = ""
-        SimulatedPrinter.ColorDataChecksum = "0000"
+        SimulatedPrinter.Cwd.Clear()
         Return True
     End Function
 
     Public Function SetColorDataVersion(ByVal h As Integer, ByVal version As String, ByVal length As Integer) As Boolean
         If Not SimulatedPrinter.Valid(h) Then Return False
-        SimulatedPrinter.ColorDataVersion = Strings.Left(version, length)
+        SimulatedPrinter.Cwd("0,1") = {Strings.Left(version, length), CwdSlot(0, 1)(1)}
         Return True
     End Function
 
+    ''' <summary>The colour (CWD) data of a buffer and media: version and checksum, empty and 0000 when cleared.</summary>
+    Private Function CwdSlot(ByVal index As Integer, ByVal media As Integer) As String()
+        Dim slot As String() = Nothing
+        If SimulatedPrinter.Cwd.TryGetValue(index & "," & media, slot) Then Return slot
+        Return {"", "0000"}
+    End Function
+
     Public Function GetColorDataVersion(ByVal h As Integer, ByRef buffer As String) As Integer
-        Return Text(h, buffer, SimulatedPrinter.ColorDataVersion)
+        Return GetColorDataVersionResEX(h, buffer, 0, 1)
     End Function
 
     Public Function GetColorDataChecksum(ByVal h As Integer, ByRef buffer As String) As Integer
-        Return Text(h, buffer, SimulatedPrinter.ColorDataChecksum)
+        Return GetColorDataChecksumResEX(h, buffer, 0, 1)
     End Function
 
-    ''' <summary>The colour data of one resolution (index 0 to 3); other indexes fail.</summary>
+    ''' <summary>The colour data of one resolution (index 0 to 3) on SD media; other indexes fail.</summary>
     Public Function GetColorDataVersionRes(ByVal h As Integer, ByRef buffer As String, ByVal index As Integer) As Integer
         Return GetColorDataVersionResEX(h, buffer, index, 1)
     End Function
@@ -175,17 +181,15 @@ Public Module DS820Stat
         Return GetColorDataChecksumResEX(h, buffer, index, 1)
     End Function
 
-    ''' <summary>Per resolution and media (1 SD, 3 PP): the version carries both numbers.</summary>
+    ''' <summary>Per resolution (0 to 3) and media (1 SD, 2 HQL, 3 PP).</summary>
     Public Function GetColorDataVersionResEX(ByVal h As Integer, ByRef buffer As String, ByVal index As Integer, ByVal media As Integer) As Integer
         If index < 0 OrElse index > 3 Then Return -1
-        If SimulatedPrinter.ColorDataVersion = "" Then Return Text(h, buffer, "")
-        Return Text(h, buffer, SimulatedPrinter.ColorDataVersion & "-" & media & index)
+        Return Text(h, buffer, CwdSlot(index, media)(0))
     End Function
 
     Public Function GetColorDataChecksumResEX(ByVal h As Integer, ByRef buffer As String, ByVal index As Integer, ByVal media As Integer) As Integer
         If index < 0 OrElse index > 3 Then Return -1
-        Dim sum As Integer = (Convert.ToInt32(SimulatedPrinter.ColorDataChecksum, 16) + If(SimulatedPrinter.ColorDataChecksum = "0000", 0, media * 16 + index)) And &HFFFF
-        Return Text(h, buffer, sum.ToString("X4"))
+        Return Text(h, buffer, CwdSlot(index, media)(1))
     End Function
 
     Public Function SetCutterMode(ByVal h As Integer, ByVal mode As Integer) As Boolean

@@ -508,8 +508,11 @@ Public Module Module2
         w.Put(1, 2)
         w.Skip(12)
         w.Put(If(current, 0, recordNo), 4)
-        w.Put(If(current, 0, 1300 + recordNo), 4)
-        w.Put(If(current, SimulatedPrinter.CurrentStatus(), &H20000 + recordNo), 4)
+        ' Error and printer status in the firmware's codes: the stored records are a paper jam
+        ' (1300), a ribbon error (1400) and a paper end (1100); now the printer is idle (0) or printing (1).
+        Dim fwStatus As Integer = If(current, If(SimulatedPrinter.CurrentStatus() = SimulatedPrinter.PrintingStatus, 1, 0), {1300, 1400, 1100}(recordNo - 1))
+        w.Put(If(current, 0, fwStatus), 4)
+        w.Put(fwStatus, 4)
         w.Put(recordNo And &HFF, 4)
         w.Put(3600L * (RECORDS + 1 - recordNo), 4)
         w.Put(&H123456789ABCL, 8)

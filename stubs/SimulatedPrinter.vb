@@ -43,13 +43,13 @@ Public NotInheritable Class SimulatedPrinter
     ''' <summary>Data tables written from files (motor, dot resistance, head and distortion correction), in blocks.</summary>
     Public Shared ReadOnly Tables As New Dictionary(Of String, List(Of Byte()))
     ''' <summary>Colour (CWD) data by buffer (0 300 dpi, 1 600 dpi, 2 slow, 3 reserve) and media (1 SD, 2 HQL, 3 PP): version and checksum.</summary>
-    Public Shared ReadOnly Cwd As New Dictionary(Of String, String())
+    Public Shared ReadOnly Cwd As New Dictionary(Of String, String()) From {
+        {"0,1", {"CD820SD300-0100", "5A3C"}}, {"1,1", {"CD820SD600-0100", "6B4D"}}, {"2,1", {"CD820SDSLOW-0100", "7C5E"}},
+        {"0,3", {"CD820PP300-0100", "4A2B"}}, {"1,3", {"CD820PP600-0100", "3B1C"}}, {"2,3", {"CD820PPSLOW-0100", "2C0D"}}}
     ''' <summary>Firmware written through the flash-rewrite step, and whether that step is open.</summary>
     Public Shared FirmwareImage() As Byte = Nothing, FlashMode As Boolean = False
     ''' <summary>Result reads left that still answer "busy" after an adjustment was started.</summary>
     Public Shared AdjustBusyReads As Integer = 0
-    Public Shared ColorDataVersion As String = "CD820-0100"
-    Public Shared ColorDataChecksum As String = "5A3C"
     Public Shared GammaTable() As Byte = Nothing
     ''' <summary>
     ''' Sixteen 9-character fields, a 4-letter tag, the 3-digit AD count and ", ": head and media

@@ -72,7 +72,7 @@ Public Class StartAndStatusTests
         Using bmp As New Bitmap(120, 80)
             bmp.Save(file, Imaging.ImageFormat.Bmp)
         End Using
-        answerer.OnForm = AnswerFile(main.OpenFileDialog1, file)
+        answerer.OnForm = AnswerFile(file)
         main.mnuFileOpen.PerformClick()
         Dim frame As frmImageFrame = main.MdiChildren.OfType(Of frmImageFrame)().Last()
         Assert.Equal("ds2w-open", frame.Text)

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Microsoft.Win32
 
 ''' <summary>
@@ -24,15 +23,25 @@ Friend Module ToolHost
         Return main
     End Function
 
-    ''' <summary>Answers an open file dialog of dialog with the given files (quoted when several), pressing Open/Save.</summary>
-    Public Function AnswerFile(ByVal dialog As FileDialog, ParamArray files As String()) As Action(Of Form)
+    ''' <summary>Answers the next open or save file dialog once, with the given files (quoted when several), pressing Open/Save.</summary>
+    Public Function AnswerFile(ParamArray files As String()) As Action(Of Form)
+        Dim answered As Boolean = False
         Return Sub(f As Form)
-                   If Not f.GetType().FullName.Contains("FileDialog") AndAlso Not f.GetType().FullName.Contains("DialogForm") Then Return
-                   Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-                   Dim nameBox As ComboBox = CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox)
-                   If nameBox Is Nothing OrElse Not nameBox.Visible Then Return
+                   If f.GetType().FullName <> "System.Windows.Forms.CommonDialog+DialogForm" OrElse answered Then Return
+                   Dim all As New List(Of Control)
+                   Dim walk As Action(Of Control) = Sub(c)
+                                                        all.Add(c)
+                                                        For Each child As Control In c.Controls
+                                                            walk(child)
+                                                        Next
+                                                    End Sub
+                   walk(f)
+                   Dim nameBox As ComboBox = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                   Dim accept As Button = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
+                   If nameBox Is Nothing OrElse accept Is Nothing Then Return
                    nameBox.Text = If(files.Length = 1, files(0), String.Join(" ", files.Select(Function(n) """" & n & """")))
-                   CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                   answered = True
+                   accept.PerformClick()
                End Sub
     End Function
 

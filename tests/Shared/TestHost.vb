@@ -55,6 +55,16 @@ Public Module TestHost
         Return parts(2) & " " & parts(3)
     End Function
 
+    ''' <summary>Runs the message loop (timers included) until done holds, for at most seconds.</summary>
+    Public Function PumpUntil(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
+        Dim deadline As DateTime = DateTime.Now.AddSeconds(seconds)
+        While Not done() AndAlso DateTime.Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return done()
+    End Function
+
     ''' <summary>Runs a command (lp, cancel) and waits for it.</summary>
     Public Function Run(ByVal command As String, ByVal args As String) As String
         Dim info As New ProcessStartInfo(command, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}

@@ -76,11 +76,11 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ReadsAndClearsColorData()
-        Assert.Equal("GetColorDataVersion() value: " & SimulatedPrinter.ColorDataVersion, Click(form.btnGetColorDataVersion))
-        Dim perRes As String = Click(form.btnGetColorDataChecksumRes)
-        Assert.Equal(4, perRes.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Length)
-        Assert.Contains("[Media = PP ] " & SimulatedPrinter.ColorDataVersion & "-30", Click(form.btnGetColorDataVersionResEX))
-        Assert.Contains("[Media = SD ] " & SimulatedPrinter.ColorDataVersion & "-10", Click(form.btnGetColorDataVersionResEX))
+        Assert.Equal("GetColorDataVersion() value: " & SimulatedPrinter.Cwd("0,1")(0), Click(form.btnGetColorDataVersion))
+        Dim perRes As String() = Click(form.btnGetColorDataChecksumRes).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal("GetColorDataChecksumRes() value: " & SimulatedPrinter.Cwd("1,1")(1), perRes(1))
+        Assert.Contains("[Media = PP ] " & SimulatedPrinter.Cwd("2,3")(0), Click(form.btnGetColorDataVersionResEX))
+        Assert.Contains("[Media = SD ] " & SimulatedPrinter.Cwd("2,1")(0), Click(form.btnGetColorDataVersionResEX))
         Assert.Equal("SetColorDataClear() result: True", Click(form.btnSetColorDataClear))
         Assert.Equal("GetColorDataChecksum() value: 0000", Click(form.btnGetColorDataChecksum))
         Assert.Equal("GetColorDataVersion() value: ", Click(form.btnGetColorDataVersion))

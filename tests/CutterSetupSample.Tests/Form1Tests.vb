@@ -26,6 +26,15 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub RefusedSizesShowTheMessage()
+        Using answerer As New DialogAnswerer()
+            form.txtImageSize4_scrap.Text = "-1"
+            form.cmdSet4.PerformClick()
+            Assert.Equal("Set FullCutterSetupEX failed.", answerer.Messages.Single())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TestPrintLandsOn8x12()
         Dim before As String() = SpoolJobs()
         form.cmdPrint1.PerformClick()

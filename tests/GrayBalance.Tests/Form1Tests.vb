@@ -64,6 +64,15 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub MissingOrShortTableGivesItsMessage()
+        Using answerer As New DialogAnswerer()
+            form.txtSelectedValue.Text = "Z9"
+            form.btnSendDataTable.PerformClick()
+            Assert.Equal("Failed to read data file.", answerer.Messages.Single())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TableHeaderByteOrderAndSum()
         Dim table As Byte() = Nothing, length As Integer
         Assert.True(BuildTable("F6.csv", table, length))

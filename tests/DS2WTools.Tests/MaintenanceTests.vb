@@ -246,6 +246,13 @@ Public Class MaintenanceTests
     End Sub
 
     <Fact>
+    Public Sub TimedMessageClosesItself()
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        MsgBoxAuto("No log data.", 1, 0)
+        Assert.InRange(watch.Elapsed.TotalSeconds, 0.5, 5)
+    End Sub
+
+    <Fact>
     Public Sub ConvertersFromADCounts()
         Assert.Equal(24.95F, ConvTemperature(512), 2)
         Assert.True(ConvTemperature(300) > 40 AndAlso ConvTemperature(800) < 10)

@@ -108,6 +108,10 @@ Public Class PrintSettingTests
         Assert.NotEqual(0, id5)
         Assert.NotEqual(id5, id12)
         Assert.Equal(0, getPaperID("(9x9)"))
+        Assert.Equal(id12, Paper.PAPER_8x12)
+        Devmode1.PrinterName = "NoSuchPrinter"
+        Assert.Equal(-1, Paper.PAPER_A4)
+        Devmode1.PrinterName = "DP-DS820"
         Assert.Equal("", Paper.PaperSize(32).Name)
     End Sub
 

@@ -22,10 +22,10 @@ Module Paper
     ''' <summary>Reads Devmode1.PrinterName's paper list into PaperSize(); unused entries have Name "".</summary>
     Public Sub GetPaperSizeInfo()
         Dim settings As New PrinterSettings()
-        settings.PrinterName = Devmode1.PrinterName
         Array.Clear(PaperSize, 0, PaperSize.Length)
         Dim i As Integer = 0
-        If settings.IsValid Then
+        If PrinterSettings.InstalledPrinters.Cast(Of String)().Contains(Devmode1.PrinterName) Then
+            settings.PrinterName = Devmode1.PrinterName
             For Each size As PaperSize In settings.PaperSizes
                 If i >= PaperSize.Length Then Exit For
                 PaperSize(i).Name = size.PaperName

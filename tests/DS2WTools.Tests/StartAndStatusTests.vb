@@ -88,6 +88,7 @@ Public Class StartAndStatusTests
 
     <Fact>
     Public Sub StatusMenuShowsThePrinter()
+        WaitPrinterIdle()
         main.mnuPrinterStatus.PerformClick()
         Forms.frmPrinterStatus.cmdGet.PerformClick()
         Assert.Equal("Idle", Forms.frmPrinterStatus.txtPrinterStatus.Text)

@@ -47,6 +47,7 @@ Public Class FormColorSampleToolTests
 
     <Fact>
     Public Sub StartShowsPrinterStatusAndFirmware()
+        WaitPrinterIdle()
         Assert.Equal("DP-DS820", form.Label_PrinterName.Text)
         Assert.Equal(SimulatedPrinter.Firmware, form.Label_FirmVer.Text)
         RaiseHandler(form, "Timer_Mon_Tick")

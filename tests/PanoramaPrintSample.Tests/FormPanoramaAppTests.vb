@@ -49,6 +49,7 @@ Public Class FormPanoramaAppTests
 
     <Fact>
     Public Sub StartChoosesPrinterAndTimerShowsStatus()
+        WaitPrinterIdle()
         Assert.Equal("DP-DS820", form.Label_PrinterName.Text)
         RaiseHandler(form, "Timer_Mon_Tick")
         Assert.Equal("Idle", form.Label_PrinterSts.Text)

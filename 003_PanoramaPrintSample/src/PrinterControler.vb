@@ -22,28 +22,7 @@ Public Class PrinterControler
     End Function
 
     Public Function GetStatusString() As String
-        Dim sts As Integer = Cx2APIWrapper.PrgEnv.GetStatus(PrinterGlobal.sPortNo)
-        Select Case sts
-            Case &H10001 : Return "Idle"
-            Case &H10002 : Return "Printing"
-            Case &H10004 : Return "STANDSTILL"
-            Case &H10008 : Return "Paper End"
-            Case &H10010 : Return "Ribbon End"
-            Case &H10020 : Return "Head Cooling Down"
-            Case &H10040 : Return "Motor Cooling Down"
-            Case &H18000 : Return "Standby Mode"
-            Case &H20001 : Return "Cover Open"
-            Case &H20002 : Return "Paper Jam"
-            Case &H20004 : Return "Ribbon Error"
-            Case &H20008 : Return "Paper definition Error"
-            Case &H20010 : Return "Data Error"
-            Case &H20020 : Return "Scrap Box Error"
-            Case Integer.MinValue : Return "Not connected"
-        End Select
-        If (sts And &H40000) <> 0 Then Return "Error(" & Hex(sts) & ")"
-        If (sts And &H80000) <> 0 Then Return "SYSTEM ERROR"
-        If (sts And &H100000) <> 0 Then Return "FLSHPROG MODE"
-        Return Hex(sts)
+        Return GetStateStr(PrinterGlobal.sPortNo)
     End Function
 
     ''' <summary>The loaded media's class by its RFID tag: PP is the high-density media.</summary>

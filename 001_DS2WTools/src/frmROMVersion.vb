@@ -1,10 +1,13 @@
 ''' <summary>Shows the printer's firmware (ROM) version.</summary>
 Friend Class frmROMVersion
-    Inherits System.Windows.Forms.Form
+    Inherits frmValueSetup
 
     Const Title As String = "ROM Version"
 
     Private Sub frmROMVersion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = Title
+        Label1.Text = "ROM version"
+        cmdSetup.Visible = False
         Text1.ReadOnly = True
         cmdGet_Click(cmdGet, EventArgs.Empty)
     End Sub

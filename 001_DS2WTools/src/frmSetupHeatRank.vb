@@ -1,6 +1,6 @@
 ''' <summary>Reads and writes the printer's heat rank (-10 to 10), as frmSetupHeadRank does the head rank.</summary>
 Friend Class frmSetupHeatRank
-    Inherits System.Windows.Forms.Form
+    Inherits frmValueSetup
 
     Const Title As String = "Setup HeatRank"
     Const RANK_MIN As Integer = -10
@@ -31,6 +31,7 @@ Friend Class frmSetupHeatRank
 
     Private Sub frmSetupHeatRank_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Me.Text = Title
+        Label1.Text = "HeatRank (" & RANK_MIN & " to " & RANK_MAX & ")"
         cmdSetup.Enabled = False
     End Sub
 

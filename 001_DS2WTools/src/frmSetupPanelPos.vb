@@ -1,8 +1,13 @@
 ''' <summary>Reads and writes the panel position (PPS) of the printer.</summary>
 Friend Class frmSetupPanelPos
-    Inherits System.Windows.Forms.Form
+    Inherits frmValueSetup
 
     Const Title As String = "Setup of Panel Position"
+
+    Private Sub frmSetupPanelPos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = Title
+        Label1.Text = "Panel position (dots)"
+    End Sub
 
     Private Sub cmdGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGet.Click
         Dim result As New CX2WProtocol.PanelPosRec

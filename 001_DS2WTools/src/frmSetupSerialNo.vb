@@ -1,12 +1,13 @@
 ''' <summary>Reads and writes the printer's serial number (1 to 12 letters or digits).</summary>
 Friend Class frmSetupSerialNo
-    Inherits System.Windows.Forms.Form
+    Inherits frmValueSetup
 
     Const Title As String = "Setup of Printer Serial No"
     Const SERIAL_MAX As Integer = 12
 
     Private Sub frmSetupSerialNo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Title
+        Label1.Text = "Printer serial No."
         Text1.MaxLength = SERIAL_MAX
     End Sub
 

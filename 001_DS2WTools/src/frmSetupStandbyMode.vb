@@ -2,14 +2,15 @@
 ''' Reads and writes the time (minutes, 0 to 60) after which the printer goes into standby mode,
 ''' as frmSetupEndKeepMode does the end keep mode.
 ''' </summary>
-Public Class frmSetupStandbyMode
-    Inherits System.Windows.Forms.Form
+Friend Class frmSetupStandbyMode
+    Inherits frmValueSetup
 
     Const Title As String = "Setup of Standby Mode Transition Time"
     Const TIME_MAX As Integer = 60
 
     Private Sub frmSetupStandbyMode_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Title
+        Label1.Text = "Standby mode transition time (min, 0 to " & TIME_MAX & ")"
         cmdSetup.Enabled = False
     End Sub
 

@@ -1,4 +1,6 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class frmSetupHeatRank
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class frmValueSetup
+    Inherits System.Windows.Forms.Form
+
 #Region "Windows Form Designer generated code "
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
@@ -28,11 +30,11 @@
         Me.SuspendLayout()
         Me.Label1.Location = New System.Drawing.Point(12, 15)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(233, 18)
-        Me.Label1.Text = "HeatRank (-10 to 10)"
+        Me.Label1.Size = New System.Drawing.Size(276, 18)
+        Me.Label1.Text = ""
         Me.Text1.Location = New System.Drawing.Point(12, 38)
         Me.Text1.Name = "Text1"
-        Me.Text1.Size = New System.Drawing.Size(233, 21)
+        Me.Text1.Size = New System.Drawing.Size(276, 21)
         Me.Text1.TabIndex = 0
         Me.cmdGet.Location = New System.Drawing.Point(12, 72)
         Me.cmdGet.Name = "cmdGet"
@@ -44,7 +46,7 @@
         Me.cmdSetup.Size = New System.Drawing.Size(75, 25)
         Me.cmdSetup.TabIndex = 2
         Me.cmdSetup.Text = "Setup"
-        Me.ClientSize = New System.Drawing.Size(257, 110)
+        Me.ClientSize = New System.Drawing.Size(300, 110)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Text1)
         Me.Controls.Add(Me.cmdGet)
@@ -53,9 +55,9 @@
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "frmSetupHeatRank"
+        Me.Name = "frmValueSetup"
         Me.ShowInTaskbar = False
-        Me.Text = Title
+        Me.Text = ""
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

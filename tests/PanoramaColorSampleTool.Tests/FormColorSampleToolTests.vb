@@ -15,10 +15,7 @@ Public Class FormColorSampleToolTests
     Private form As FormColorSampleTool
 
     Public Sub New()
-        Dim start As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "006_PanoramaColorSampleTool", "src", "bin"))
-        Directory.CreateDirectory(start)
-        Environment.CurrentDirectory = start
-        Registry.CurrentUser.DeleteSubKeyTree(RegKey, False)
+        StartIn("006_PanoramaColorSampleTool", RegKey)
         form = StartForm()
     End Sub
 
@@ -28,13 +25,6 @@ Public Class FormColorSampleToolTests
         f.Timer_Mon.Enabled = False
         Return f
     End Function
-
-    Private Shared Sub ChoosePrinter(ByVal f As Form)
-        Dim dialog As DlgPortSelecter = TryCast(f, DlgPortSelecter)
-        If dialog Is Nothing Then Return
-        dialog.ListBox_Printer.SelectedItem = "DP-DS820"
-        dialog.OK_Button.PerformClick()
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()

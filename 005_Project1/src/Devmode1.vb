@@ -34,7 +34,7 @@ Module Devmode1
 
     Public PrinterName As String = ""
     ''' <summary>The printer's settings as the spooler holds them, read by ExDevModeTopSearch.</summary>
-    Public TopSettings As PrinterSettings
+    Private TopSettings As PrinterSettings
 
     Public Sub ExDevModeTopSearch()
         TopSettings = New PrinterSettings()
@@ -46,7 +46,12 @@ Module Devmode1
     ''' driver knows are handed to the driver for this printer's next job.
     ''' </summary>
     Public Sub PrintSetting(ByVal ps As PRINT_SETTING, ByVal pd As PrintDocument)
-        pd.PrinterSettings.PrinterName = PrinterName
+        ' The settings start from the printer's own, as ExDevModeTopSearch read them.
+        If TopSettings IsNot Nothing AndAlso TopSettings.PrinterName = PrinterName Then
+            pd.PrinterSettings = CType(TopSettings.Clone(), PrinterSettings)
+        Else
+            pd.PrinterSettings.PrinterName = PrinterName
+        End If
         Dim page As PageSettings = pd.DefaultPageSettings
         Dim paperId As Integer = ps.PaperSize
         If paperId = 0 Then paperId = getPaperID("(8x12)")

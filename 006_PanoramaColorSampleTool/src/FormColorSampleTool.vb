@@ -390,6 +390,8 @@ Public Class FormColorSampleTool
             Exit Sub
         End If
 
+        ShowWaitMessage("Printing...")
+
         Dim i As Integer
 
         For i = 0 To sBmpSampleTbl.Length - 1
@@ -449,7 +451,6 @@ Public Class FormColorSampleTool
 
         Me.Button_ProcAndPrint.Enabled = True
 
-        Rem I don't know why ending message is not shown
         HideWaitMessage()
 
     End Sub
@@ -524,7 +525,7 @@ Public Class FormColorSampleTool
         Return True
 
     End Function
-    Private Sub Button_SetDutyParam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_SetDutyParam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SetDutyParam.Click
 
         SetDutyParameters()
 
@@ -717,6 +718,8 @@ Public Class FormColorSampleTool
     Private Sub ProcSampleImage(Optional ByVal bWithPrint As Boolean = False)
         Dim dst As Bitmap
         Dim param As ClassPanoramaCommon.StructDutyImageParam
+
+        ShowWaitMessage("Processing...")
 
         ' Sized from the current paper fields. sBmpSrc is non-null here only because Button_Proc
         ' is enabled only after a successful load.

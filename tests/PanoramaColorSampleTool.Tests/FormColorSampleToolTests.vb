@@ -65,7 +65,7 @@ Public Class FormColorSampleToolTests
         form.TextBox_LUTFilename.Text = lut
         form.Numeric_Scale.Value = 600
         form.Numeric_LUTPos.Value = 300
-        Assert.True(CBool(GetType(FormColorSampleTool).GetMethod("SetDutyParameters", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, Nothing)))
+        form.Button_SetDutyParam.PerformClick()
         Assert.Equal(0.9D, form.Numeric_Img1Y.Value)
         Assert.Equal(1.1D, form.Numeric_Img1C.Value)
         Assert.Equal(1.1D, form.Numeric_Img2Y.Value)

@@ -682,6 +682,7 @@ Public Class FormPanoramaApp
         Try
             'イメージをロード
             If Not Me.sBmpSrc Is Nothing Then
+                Me.PictureBox_SrcImg.Image = Nothing
                 Me.sBmpSrc.Dispose()
                 Me.sBmpSrc = Nothing
             End If

@@ -32,7 +32,6 @@ Friend Class frmMain
         ' CvPort is replaced only when both initialization and registration succeed. On any
         ' failure the previously opened port stays in use.
         buffer = GetCvPort.GetPortName(GetCvPort.PrinterName(GetCvPort.Printeridx))
-        GetCvPort.PrinterPortName = buffer
         ret = DS820Stat.CvInitialize(buffer)
         If ret < 0 Then
             MsgBox("Initialize Error." & vbCrLf & "Please check the suitability of the printer and the application.")
@@ -41,6 +40,7 @@ Friend Class frmMain
                 MsgBox("Initialize Error(internal)." & vbCrLf & "Please check the suitability of the printer and the application.")
             Else
                 GetCvPort.CvPort = ret
+                GetCvPort.PrinterPortName = buffer
             End If
         End If
     End Sub

@@ -480,7 +480,7 @@ Public Module Module2
         w.Text(If(SimulatedPrinter.UsbSerialEnable = 1, SimulatedPrinter.SerialNo, ""), 32)
         w.Text(SimulatedPrinter.Firmware, 16)
         w.Skip(40)
-        For Each slot As String In {"0,1", "1,1", "2,1", "3,1", "0,3", "1,3", "2,3", "3,3"}
+        For Each slot As String In {"0,3", "1,3", "2,3", "3,3", "0,1", "1,1", "2,1", "3,1"}
             Dim cwd As String() = Nothing
             SimulatedPrinter.Cwd.TryGetValue(slot, cwd)
             w.Text(If(cwd Is Nothing, "", cwd(0)), 32)
@@ -489,8 +489,8 @@ Public Module Module2
         Next
         w.Put(0, 2)
         w.Put(CInt(SimulatedPrinter.Maintenance("HeatRank")) + 10, 2)
-        w.Put(CInt(SimulatedPrinter.Maintenance("PrintPosAdj")), 2)
-        w.Put(CInt(SimulatedPrinter.Maintenance("CutPosAdj")), 2)
+        w.Put(TenthsOfMm("PrintPosAdj"), 2)
+        w.Put(TenthsOfMm("CutPosAdj"), 2)
         w.Put(CInt(SimulatedPrinter.Maintenance("GateTime")), 2)
         w.Put(Convert.ToInt32(SimulatedPrinter.Maintenance("GainR"), 16), 2)
         w.Put(Convert.ToInt32(SimulatedPrinter.Maintenance("GainG"), 16), 2)
@@ -498,6 +498,11 @@ Public Module Module2
         w.Skip(48)
         w.Put(RECORDS, 4)
         Return w.Finish()
+    End Function
+
+    ''' <summary>A position adjustment kept in dots, as the log gives it: in 0.1 mm.</summary>
+    Private Function TenthsOfMm(ByVal key As String) As Integer
+        Return CInt(Math.Round(CInt(SimulatedPrinter.Maintenance(key)) * 254 / SimulatedPrinter.ResolutionV))
     End Function
 
     ''' <summary>A stored error record (record 1 the latest), or the printer's current state (-1).</summary>

@@ -175,8 +175,15 @@ Public Class MaintenanceTests
     Public Sub ErrorLogLatestChosenAndSaved()
         main.mnuOptionErrorLogCX2W.PerformClick()
         Dim log As frmPrinterLogC_DS820 = Forms.frmPrinterLogC_DS820
+        SimulatedPrinter.Maintenance("PrintPosAdj") = "44"
+        SimulatedPrinter.Maintenance("CutPosAdj") = "-12"
         log.Button_GetLatestLog.PerformClick()
         Assert.StartsWith("DS820", log.Label_Model.Text)
+        Assert.StartsWith(SimulatedPrinter.Cwd("0,3")(0), log.TmplCWD_HDM.lbl300Ver.Text)
+        Assert.StartsWith(SimulatedPrinter.Cwd("0,1")(0), log.TmplCWD_RX.lbl300Ver.Text)
+        ' 44 and -12 dots at 300 dpi.
+        Assert.Equal("3.7", log.Label_PrintPosOffset.Text)
+        Assert.Equal("-1.0", log.Label_CutPosOffset.Text)
         Assert.Equal("1", log.Label_RecNo.Text)
         Assert.Equal("Paper Jam", log.Label_PrinterStsStr.Text)
         log.RecSelecter.Value = 2

@@ -237,6 +237,7 @@ Partial Public Class Form1
                         btnK5.Click, _
                         btnK6.Click
 
+        CType(sender, Control).Focus()
         changeSelectedValue()
     End Sub
 

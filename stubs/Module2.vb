@@ -133,12 +133,16 @@ Public Module Module2
         Return tag & "-" & CInt(SimulatedPrinter.Maintenance(key)).ToString("0000")
     End Function
 
+    Private Function StoreRegist(ByVal tag As String, ByVal resolution As Integer, ByVal v As Integer) As Boolean
+        Return v >= 0 AndAlso v <= 9999 AndAlso Store(tag & resolution, v)
+    End Function
+
     Public Function PRINTER_MNTR_HeadRegistCor(ByVal resolution As Integer) As String
         Return Regist("COR", resolution)
     End Function
 
     Public Function PRINTER_MNTW_HeadRegistCor(ByVal resolution As Integer, ByVal v As Integer) As Boolean
-        Return v >= 0 AndAlso v <= 9999 AndAlso Store("COR" & resolution, v)
+        Return StoreRegist("COR", resolution, v)
     End Function
 
     Public Function PRINTER_MNTR_HeadRegistExt1Cor(ByVal resolution As Integer) As String
@@ -146,7 +150,7 @@ Public Module Module2
     End Function
 
     Public Function PRINTER_MNTW_HeadRegistExt1Cor(ByVal resolution As Integer, ByVal v As Integer) As Boolean
-        Return v >= 0 AndAlso v <= 9999 AndAlso Store("CE1" & resolution, v)
+        Return StoreRegist("CE1", resolution, v)
     End Function
 
     Public Function PRINTER_MNTR_HeadRegistExt2Cor(ByVal resolution As Integer) As String
@@ -154,7 +158,7 @@ Public Module Module2
     End Function
 
     Public Function PRINTER_MNTW_HeadRegistExt2Cor(ByVal resolution As Integer, ByVal v As Integer) As Boolean
-        Return v >= 0 AndAlso v <= 9999 AndAlso Store("CE2" & resolution, v)
+        Return StoreRegist("CE2", resolution, v)
     End Function
 
     Public Function PRINTER_MNTR_HeadCounter() As String

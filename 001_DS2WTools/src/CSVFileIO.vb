@@ -19,15 +19,14 @@ Public Class CSVFileIO
         End Get
 
         Set(ByVal value As String)
-            ' The search is case-insensitive, while Replace below only fills in the exact
-            ' spelling "$DATE".
+            ' The search is case-insensitive, and so is the Replace below.
             Dim upper As String = value.ToUpper
             Dim idx As Integer = upper.IndexOf("$DATE")
             Dim work As String = value
             If idx >= 0 Then
                 ' The placeholder gets the current time to the minute, so two files named
                 ' within the same minute get the same name.
-                work = work.Replace("$DATE", Format(Now(), "yyyyMMdd-HHmm"))
+                work = Replace(work, "$DATE", Format(Now(), "yyyyMMdd-HHmm"), 1, -1, CompareMethod.Text)
             Else
                 work = value
             End If
@@ -60,12 +59,12 @@ Public Class CSVFileIO
         Dim ret As Boolean = False
         If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Me.sCsvFilename = dialog.FileName
-            Me._OpenCsvFile()
-            ret = True
+            ret = Me._OpenCsvFile()
         Else
             ret = False
         End If
 
+        dialog.Dispose()
         Return ret
     End Function
 
@@ -73,7 +72,9 @@ Public Class CSVFileIO
     ''' After this, writes are silently dropped until a file is opened again.
     ''' </summary>
     Public Sub Close()
-        Me.csvWriter.Close()
+        If Me.csvWriter IsNot Nothing Then
+            Me.csvWriter.Close()
+        End If
         Me.bOpend = False
     End Sub
 

@@ -989,7 +989,7 @@ Public Module CX2WProtocol
                 strlist(117) = ","
                 strlist(118) = (cutterMode).ToString
                 strlist(119) = ","
-                strlist(120) = (fullCutterSetupPrm).ToString
+                strlist(120) = String.Join(" ", Array.ConvertAll(fullCutterSetupPrm, Function(v) v.ToString()), 0, NUM_FULL_CUTTER_PARAM)
                 strlist(121) = ","
                 strlist(122) = (overcoatMode).ToString
                 strlist(123) = ","
@@ -2018,7 +2018,7 @@ Public Module CX2WProtocol
     ''' </summary>
     Public Function Convert_StatusToString(ByVal uiStat As UInt32) As String
         Convert_StatusToString = "Unknown"
-        If uiStat = &H80000000 Then
+        If uiStat = &H80000000UI Then
             Convert_StatusToString = "Error"
         ElseIf uiStat And &H10000 Then
             Select Case uiStat

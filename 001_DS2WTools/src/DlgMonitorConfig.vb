@@ -73,7 +73,7 @@ Public Class DlgMonitorConfig
         If i >= 0 Then
             ' The name has minute resolution, so two runs in the same minute get the same name.
             s = Format(Now, "yyyyMMdd-HHmm")
-            t = t.Replace("$DATE", s)
+            t = Replace(t, "$DATE", s, 1, -1, CompareMethod.Text)
         Else
             t = sFileName
         End If
@@ -175,6 +175,7 @@ Public Class DlgMonitorConfig
                 TextBox_FilePath.Text = .SelectedPath
             End If
         End With
+        dlg.Dispose()
         dlg = Nothing
 
     End Sub
@@ -183,7 +184,10 @@ Public Class DlgMonitorConfig
 
         If TextBox_Repeat.Text.Length > 0 Then
             ' Empty text keeps the previous count.
-            sRepeatTime = Integer.Parse(TextBox_Repeat.Text)
+            Dim v As Integer
+            If Integer.TryParse(TextBox_Repeat.Text, v) Then
+                sRepeatTime = v
+            End If
         End If
 
     End Sub

@@ -144,7 +144,9 @@ Label_COMPLETE:
         Dim adjData As CX2WProtocol.AdjustColoSensorResult
         Dim labelBackColor As Color
 
-        Timer_PolColorSensResult.Enabled = False
+        If (bWithAdjust) Then
+            Timer_PolColorSensResult.Enabled = False
+        End If
 
         ' The read gets a string already BUFFER_SIZE characters long, matching its size argument,
         ' so keep the two in step.
@@ -274,7 +276,7 @@ Label_COMPLETE:
         Dim sts As Integer
         Dim recvResultData As CX2WProtocol.ColorRibonStatus
 
-        Timer_PolColorSensResult.Enabled = False
+        Timer_ColorRibonStatusResult.Enabled = False
 
         recvData = New String(ControlChars.NullChar, BUFFER_SIZE)
         sts = PRINTER_MNT_RD_ColorRibonStatus(recvData, BUFFER_SIZE)
@@ -337,6 +339,7 @@ Label_COMPLETE:
                     GoTo Label_COMPLETE
                 Else
                     sPollCount += 1
+                    Timer_ColorRibonStatusResult.Enabled = True
                     Exit Sub
                 End If
             ' Other status codes fall through and show the values with the status text left

@@ -37,7 +37,6 @@ Public Class frmColorSensorAdjustmentC
 			' Init Status & Result ON
 			Label_AdjColorSensStatus.Text = "WRK"
 
-			Label_AdjColorSensStatus.Text = BEGIN_STR
 			Label_AdjColorSensGate.Text = BEGIN_STR
 			Label_RawR.Text = BEGIN_STR
 			Label_RawG.Text = BEGIN_STR

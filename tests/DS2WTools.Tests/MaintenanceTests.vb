@@ -164,6 +164,7 @@ Public Class MaintenanceTests
         main.mnuOptionSetupColorSensor.PerformClick()
         Dim sensor As frmColorSensorAdjustmentC = Forms.frmColorSensorAdjustmentC
         sensor.Button_AdjColorSens.PerformClick()
+        Assert.Equal("WRK", sensor.Label_AdjColorSensStatus.Text)
         Assert.True(PumpUntil(Function() sensor.Label_AdjColorSensStatus.Text = "OK"))
         ' Gain 1A3C: offset 0x1A, coefficient 0x3C.
         Assert.Equal("26", sensor.Label_GainOffsetR.Text)

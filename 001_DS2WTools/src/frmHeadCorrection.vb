@@ -556,6 +556,7 @@ ErrorHandler:
 
         If ((BasVal300 < 0) Or (BasVal600 < 0) Or (BasVal610 < 0)) Then
             MsgBox("Invalid values.")
+            Exit Sub
         End If
 
         'Send SET command for each read result 
@@ -604,7 +605,12 @@ ErrorHandler:
         If GetResponse <> "" Then
             ' Mid is 1-based but IndexOf is 0-based, so adding 5 lands on the character just after
             ' "COR-". For "COR-1234", IndexOf gives 0 and Mid(…, 5, 4) gives "1234".
-            BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("COR-") + 5, 4))
+            Try
+                BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("COR-") + 5, 4))
+            Catch ex As Exception
+                MsgBox("Printer not responding")
+                Exit Sub
+            End Try
             txtCorBas300.Text = BasVal
         Else
             MsgBox("Printer not responding")
@@ -613,7 +619,12 @@ ErrorHandler:
 
         GetResponse = PRINTER_MNTR_HeadRegistCor(600)
         If GetResponse <> "" Then
-            BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("COR-") + 5, 4))
+            Try
+                BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("COR-") + 5, 4))
+            Catch ex As Exception
+                MsgBox("Printer not responding")
+                Exit Sub
+            End Try
             txtCorBas600.Text = BasVal
         Else
             MsgBox("Printer not responding")
@@ -622,7 +633,12 @@ ErrorHandler:
 
         GetResponse = PRINTER_MNTR_HeadRegistCor(610)
         If GetResponse <> "" Then
-            BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("COR-") + 5, 4))
+            Try
+                BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("COR-") + 5, 4))
+            Catch ex As Exception
+                MsgBox("Printer not responding")
+                Exit Sub
+            End Try
             txtCorBas610.Text = BasVal
         Else
             MsgBox("Printer not responding")
@@ -688,7 +704,12 @@ ErrorHandler:
         If GetResponse <> "" Then
             ' Adding 5 to the 0-based position of "CE1-" gives the 1-based start of the four value
             ' characters.
-            BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("CE1-") + 5, 4))
+            Try
+                BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("CE1-") + 5, 4))
+            Catch ex As Exception
+                MsgBox("Printer not responding")
+                Exit Sub
+            End Try
             txtExtCor300_1.Text = BasVal
         Else
             MsgBox("Printer not responding")
@@ -697,7 +718,12 @@ ErrorHandler:
 
         GetResponse = PRINTER_MNTR_HeadRegistExt1Cor(600)
         If GetResponse <> "" Then
-            BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("CE1-") + 5, 4))
+            Try
+                BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("CE1-") + 5, 4))
+            Catch ex As Exception
+                MsgBox("Printer not responding")
+                Exit Sub
+            End Try
             txtExtCor600_1.Text = BasVal
         Else
             MsgBox("Printer not responding")
@@ -706,7 +732,12 @@ ErrorHandler:
 
         GetResponse = PRINTER_MNTR_HeadRegistExt1Cor(610)
         If GetResponse <> "" Then
-            BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("CE1-") + 5, 4))
+            Try
+                BasVal = Convert.ToInt32(Mid(GetResponse, GetResponse.IndexOf("CE1-") + 5, 4))
+            Catch ex As Exception
+                MsgBox("Printer not responding")
+                Exit Sub
+            End Try
             txtExtCor610_1.Text = BasVal
         Else
             MsgBox("Printer not responding")
@@ -786,6 +817,7 @@ ErrorHandler:
 
             If ((ExValPrm1_300 < 0) Or (ExValPrm1_600 < 0) Or (ExValPrm1_610 < 0)) Then
                 MsgBox("Invalid values.(PRM1)")
+                Exit Sub
             End If
         Catch ex As Exception
             MsgBox("Values are empty, or invalid values.(PRM1)")
@@ -798,6 +830,7 @@ ErrorHandler:
             ExValPrm2_610 = Convert.ToInt32(txtExtCor610_2.Text)
             If ((ExValPrm2_300 < 0) Or (ExValPrm2_600 < 0) Or (ExValPrm2_610 < 0)) Then
                 MsgBox("Invalid values.(PRM2)")
+                Exit Sub
             End If
         Catch ex As Exception
             MsgBox("Values are empty, or invalid values.(PRM2)")

@@ -60,8 +60,7 @@ Friend Class frmImageFrame
         ' Only the first paint after Load resizes the form. Clearing Init stops later paints from
         ' undoing the user's resizing. PictureBox1 is AutoSize, so its size matches the picture.
         If Init Then
-            Me.Width = Me.PictureBox1.Width
-            Me.Height = Me.PictureBox1.Height
+            Me.ClientSize = Me.PictureBox1.Size
 
             Init = False
 

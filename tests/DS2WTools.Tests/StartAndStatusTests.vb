@@ -78,6 +78,8 @@ Public Class StartAndStatusTests
         Assert.Equal("ds2w-open", frame.Text)
         Assert.Equal(120, frame.PictureBox1.Image.Width)
         Assert.Equal(Path.GetTempPath().TrimEnd("/"c), FilePath1)
+        ' The first paint fits the inside of the window, not its outer size, to the picture.
+        Assert.True(PumpUntil(Function() frame.ClientSize = frame.PictureBox1.Size))
 
         frame.Activate()
         answerer.OnForm = Sub(f) If f.Text = "Print" AndAlso f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick()

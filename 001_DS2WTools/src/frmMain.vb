@@ -26,7 +26,9 @@ Friend Class frmMain
             Exit Sub
         End If
 
-        frmPortSetting.ShowDialog()
+        If frmPortSetting.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+            Exit Sub
+        End If
 
 
         ' CvPort is replaced only when both initialization and registration succeed. On any
@@ -168,6 +170,8 @@ Friend Class frmMain
         Exit Sub
 
 LABEL_END:
+        progress.Close()
+        progress.Dispose()
         MsgBox("FileOpen Error")
         FileClose(1)
 
@@ -499,12 +503,16 @@ xx:
     End Sub
 
     ''' <summary>
-    ''' Assumes the active MDI child is a frmImageFrame with an image loaded.
+    ''' Cancels printing unless the active MDI child is a frmImageFrame with an image loaded.
     ''' </summary>
     Private Sub pd_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
         Dim frm As frmImageFrame = _
-             DirectCast(ActiveMdiChild, frmImageFrame)
+             TryCast(ActiveMdiChild, frmImageFrame)
+        If frm Is Nothing OrElse frm.PictureBox1.Image Is Nothing Then
+            e.Cancel = True
+            Exit Sub
+        End If
         Dim bmp As Image = frm.PictureBox1.Image
 
         Dim space_w As Single

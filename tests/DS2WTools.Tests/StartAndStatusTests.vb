@@ -86,6 +86,16 @@ Public Class StartAndStatusTests
         Dim before As String() = SpoolJobs()
         main.mnuFilePrint.PerformClick()
         Assert.Contains("%%Pages: 1", NewJobs(before, 1).Single())
+
+        ' Another type, here an upper-case extension, opens a frame without a picture; printing it
+        ' is cancelled.
+        Dim upper As String = Path.Combine(Path.GetTempPath(), "ds2w-upper.BMP")
+        IO.File.Copy(file, upper, True)
+        answerer.OnForm = AnswerFile(upper)
+        main.mnuFileOpen.PerformClick()
+        main.MdiChildren.OfType(Of frmImageFrame)().Last().Activate()
+        answerer.OnForm = Sub(f) If f.Text = "Print" AndAlso f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick()
+        main.mnuFilePrint.PerformClick()
     End Sub
 
     <Fact>

@@ -239,6 +239,7 @@ PROC_ERR:
 PROC_ERR:
         MsgBox("FileOpen Error", , "DS2-Tools")
         FileClose(1)
+        If sw IsNot Nothing Then sw.Close()
     End Sub
 
 End Class

@@ -35,6 +35,7 @@ Public Class frmPageCountMonitor
         Button_Start.Enabled = False
         Button_Stop.Enabled = True
         CheckBox_SaveCSV.Enabled = False
+        Timer_Monitor.Interval = TrackBar_SamplingHz.Value * 50
         Timer_Monitor.Enabled = True             'スタート
 
         ' 最内部カーソルをStopにリセット
@@ -128,8 +129,8 @@ Public Class frmPageCountMonitor
         TextBox_SamplingRate.Text = ivalue.ToString() & "ms"
 
 
-        ' The interval is changed only while monitoring. Stopping and restarting makes the new
-        ' interval count from now.
+        ' The interval is changed here only while monitoring; Start applies the slider value
+        ' otherwise. Stopping and restarting makes the new interval count from now.
         If Button_Start.Enabled = False Then
             '実行中の場合のみの処理
             'タイマーの一旦停止

@@ -44,7 +44,8 @@ Friend Class frmPrintSheetsCounter
         If CvSetClearCounterA(GetCvPort.CvPort) Then
             ' The value is read back from the printer after clearing rather than assumed to be
             ' zero, so the label shows what the printer now holds.
-            labCounterA.Text = CvGetCounterA(GetCvPort.CvPort)
+            Dim ret As Integer = CvGetCounterA(GetCvPort.CvPort)
+            labCounterA.Text = If(ret >= 0, ret.ToString(), "Error")
         Else
             MsgBox("Printer not responding")
         End If
@@ -54,7 +55,8 @@ Friend Class frmPrintSheetsCounter
     Private Sub cmdClearB_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClearB.Click
 
         If CvSetClearCounterB(GetCvPort.CvPort) Then
-            labCounterB.Text = CvGetCounterB(GetCvPort.CvPort)
+            Dim ret As Integer = CvGetCounterB(GetCvPort.CvPort)
+            labCounterB.Text = If(ret >= 0, ret.ToString(), "Error")
         Else
             MsgBox("Printer not responding")
         End If
@@ -63,7 +65,8 @@ Friend Class frmPrintSheetsCounter
 
     Private Sub cmdClearM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClearM.Click
         If SetClearCounterM(GetCvPort.CvPort) Then
-            labCounterM.Text = GetCounterM(GetCvPort.CvPort)
+            Dim ret As Integer = GetCounterM(GetCvPort.CvPort)
+            labCounterM.Text = If(ret >= 0, ret.ToString(), "Error")
         Else
             MsgBox("Printer not responding")
 

@@ -78,7 +78,10 @@ Public Class frmPrinterLogC
         Dim msg As String
         Call SetEnableButtons(False)
         Call SwDisplayMode(True)
-        Call Log_QueryInfo(stLogInfoData)
+        If Log_QueryInfo(stLogInfoData) = False Then
+            Call SetEnableButtons(True)
+            Exit Sub
+        End If
         If dataFile.OpenWithDialog("CX2Log_") = False Then
             Call SetEnableButtons(True)
             Exit Sub
@@ -102,6 +105,7 @@ Public Class frmPrinterLogC
                     frmProg.Close()
                     frmMain.Enabled = True
                     MsgBox("Error in send log query command.")
+                    dataFile.Close()
                     GoTo SaveLog_End
                 End If
                 If monLogData.Parse(buf, 0) = False Then
@@ -109,6 +113,7 @@ Public Class frmPrinterLogC
                     frmProg.Close()
                     frmMain.Enabled = True
                     MsgBox("Error in parse message.")
+                    dataFile.Close()
                     GoTo SaveLog_End
                 Else
                     If i = 1 Then

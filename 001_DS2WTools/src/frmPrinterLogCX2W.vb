@@ -107,7 +107,10 @@ Partial Public Class frmPrinterLog
 
         Call SwDisplayMode(True)    ' ErrorLog Mode
 
-        Call Log_QueryInfo(stLogInfoData)
+        If Log_QueryInfo(stLogInfoData) = False Then
+            Call SetEnableButtons(True)
+            Exit Sub
+        End If
 
         ' A VB bound of 512 gives 513 elements, indices 0 to 512.
         ReDim bufDetailedlog(512)
@@ -136,6 +139,7 @@ Partial Public Class frmPrinterLog
                         MsgBox("Error occurred in sending the query command.")
                         ' On a query or parse failure the summary message is skipped. The jump to
                         ' EndProc only releases the buffer.
+                        logFile.Close()
                         GoTo EndProc
                     End If
 
@@ -146,6 +150,7 @@ Partial Public Class frmPrinterLog
                         dlgInfinProgress.Close()
                         frmMain.Enabled = True
                         MsgBox("Error occurred in parse message.")
+                        logFile.Close()
                         GoTo EndProc
                     End If
 
@@ -627,7 +632,9 @@ ErtyLabel:
         End If
 
         '-- Query Info --
-        Log_QueryInfo(stLogInfo)    ' Not parameter check.
+        If Log_QueryInfo(stLogInfo) = False Then
+            GoTo ErrorLabal
+        End If
         ' The information block is written before any polled record, so it heads the monitor CSV.
         csvMonLogFile.WriteLogInfo(stLogInfo, 0)
 
@@ -643,6 +650,7 @@ ErtyLabel:
         Return True
 
 ErrorLabal:
+        csvMonLogFile.Close()
         Button_MonStart.Enabled = True
         Button_MonStop.Enabled = False
         Button_MonitorConf.Enabled = True

@@ -90,7 +90,7 @@ Public Class frmPrinterLogC_DS820
             Exit Sub
         End If
         sCurRecPos = REQ_CURRENT_LOG
-        Log_QueryRec(CUInt(sCurRecPos))
+        Log_QueryRec(UInt32.MaxValue)
         SetEnableButtons(True)
     End Sub
 
@@ -108,7 +108,10 @@ Public Class frmPrinterLogC_DS820
         SwDisplayMode(True)
         ' The info block is re-read so that the file header and the record count match the printer
         ' at save time.
-        Log_QueryInfo(stLogInfoData)
+        If Not Log_QueryInfo(stLogInfoData) Then
+            SetEnableButtons(True)
+            Exit Sub
+        End If
 
         'Get log data
         ReDim bytData(BUFFER_SIZE)
@@ -140,6 +143,7 @@ Public Class frmPrinterLogC_DS820
                 wd.Close()
                 frmMain.Enabled = True
                 MsgBox("Error in send log query command.")
+                csvFile.Close()
                 GoTo EndSave
             End If
 
@@ -152,6 +156,7 @@ Public Class frmPrinterLogC_DS820
                 wd.Close()
                 frmMain.Enabled = True
                 MsgBox("Error in parse message.")
+                csvFile.Close()
                 GoTo EndSave
             End If
 
@@ -274,12 +279,12 @@ QueryError:
         Dim bytData(BUFFER_SIZE) As Byte
         Dim MsgBoxString As String
 
-        ' The record number must not exceed the stored count. Otherwise the selector is reset to 0
-        ' and the display cleared.
-        If stLogInfoData.numOfRec >= recNum Then
+        ' The record number must not exceed the stored count, except for the current-log request
+        ' (UInt32.MaxValue). Otherwise the selector is reset to 0 and the display cleared.
+        If recNum = UInt32.MaxValue OrElse stLogInfoData.numOfRec >= recNum Then
 
             ' query the spec log index
-            If Not PRINTER_ERR_LOG_QueryStdLog(CInt(recNum), bytData, BUFFER_SIZE) Then
+            If Not PRINTER_ERR_LOG_QueryStdLog(If(recNum = UInt32.MaxValue, REQ_CURRENT_LOG, CInt(recNum)), bytData, BUFFER_SIZE) Then
                 MsgBox("Error in send log query command.")
                 GoTo QueryError
             End If
@@ -293,7 +298,7 @@ QueryError:
 
             DispLogRecord(RecBuff)     'Display
 
-            If Not recNum = REQ_CURRENT_LOG Then
+            If Not recNum = UInt32.MaxValue Then
                 RecSelecter.Value = CDec(recNum)
             End If
         Else

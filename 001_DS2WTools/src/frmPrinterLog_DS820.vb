@@ -150,7 +150,10 @@ Partial Public Class frmPrinterLog_DS820
         Call SetEnableButtons(False)
         Call SwDisplayMode(True)
 
-        Call Log_QueryInfo(stLogInfoData)
+        If Log_QueryInfo(stLogInfoData) = False Then
+            Call SetEnableButtons(True)
+            Exit Sub
+        End If
 
         ReDim readData(512)
 
@@ -176,6 +179,7 @@ Partial Public Class frmPrinterLog_DS820
                     Progress.Close()
                     frmMain.Enabled = True
                     MsgBox("Error occurred in sending the query command.")
+                    csvOut.Close()
                     Call SetEnableButtons(True)
                     Exit Sub
                 End If
@@ -187,6 +191,7 @@ Partial Public Class frmPrinterLog_DS820
                     Progress.Close()
                     frmMain.Enabled = True
                     MsgBox("Error occurred in parse message.")
+                    csvOut.Close()
                     Call SetEnableButtons(True)
                     Exit Sub
                 End If

@@ -17,6 +17,11 @@ Public Class frmSetupSystemTime
     Private Sub btnSetSystemTime_Click(sender As Object, e As EventArgs) Handles btnSetSystemTime.Click
         Dim s As String
 
+        If numDay.Value > Date.DaysInMonth(CInt(numYear.Value), CInt(numMonth.Value)) Then
+            MessageBox.Show("The selected day does not exist in the selected month.")
+            Exit Sub
+        End If
+
         ' Inputs stay disabled while the time is sent to the printer.
         controlEnableChange(False)
 

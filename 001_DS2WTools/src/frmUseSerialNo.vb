@@ -140,7 +140,7 @@ Friend Class frmUseSerialNo
                 wdata = Split(retdata(2), "&")
                 ' Only a port match keeps pbuf and ends the search; otherwise the match is dropped
                 ' and scanning resumes.
-                If StrComp(wdata(3), PrinterPortName, CompareMethod.Text) = 0 Then
+                If wdata.Length >= 4 AndAlso StrComp(wdata(3), PrinterPortName, CompareMethod.Text) = 0 Then
                     Exit For
                 Else
                     pbuf = ""

@@ -364,6 +364,7 @@ Partial Public Class Form1
         bStat = DS820Stat.SetGammaTable(PortNo, RecvDat, RecvDat.Length)         ' Set Gamma Table (Rev. 50 and later)
         If Not bStat Then
             MsgBox("Failed to SetGammaTable()", MsgBoxStyle.SystemModal)
+            Return
         End If
 
         'GetGammaTableChecksum

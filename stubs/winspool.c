@@ -1,7 +1,6 @@
-/* STAND-IN: the Windows spooler's job calls (winspool.Drv OpenPrinterW, EnumJobsA, ClosePrinter)
+/* STAND-IN: the Windows spooler's job calls (winspool.Drv OpenPrinterW, EnumJobsW, ClosePrinter)
  * that 002's Module1 declares, answered from CUPS. Mono maps "winspool.Drv" to this library
- * through a dllmap in the part's app.config. Handles are small numbers, as EnumJobs takes one
- * as a 32-bit Integer. */
+ * through a dllmap in the part's app.config. Handles are small numbers standing for printer names. */
 #include <cups/cups.h>
 #include <stdlib.h>
 #include <string.h>
@@ -38,13 +37,14 @@ int OpenPrinterW(const unsigned char *name, void **printer, void *defaults)
 
 /* Like Windows: with too small a buffer it fails and says how many bytes the jobs need, so a
  * caller passing cbBuf 0 learns whether any job is queued from pcbNeeded. */
-int EnumJobsA(int printer, int firstJob, int noJobs, int level, void *jobs, int cbBuf, int *pcbNeeded, int *pcReturned)
+int EnumJobsW(void *printer, int firstJob, int noJobs, int level, void *jobs, int cbBuf, int *pcbNeeded, int *pcReturned)
 {
     cups_job_t *list;
     int count, wanted;
+    long h = (long)printer;
     (void)level;
-    if (printer < 1 || printer > MAX_HANDLES || names[printer - 1] == NULL) return 0;
-    count = cupsGetJobs(&list, names[printer - 1], 0, CUPS_WHICHJOBS_ACTIVE);
+    if (h < 1 || h > MAX_HANDLES || names[h - 1] == NULL) return 0;
+    count = cupsGetJobs(&list, names[h - 1], 0, CUPS_WHICHJOBS_ACTIVE);
     if (count < 0) count = 0;
     cupsFreeJobs(count, list);
     wanted = count - firstJob;

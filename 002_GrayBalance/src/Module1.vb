@@ -9,7 +9,7 @@ Imports System.Runtime.InteropServices
 Module Module1
     Public Declare Unicode Function OpenPrinter Lib "winspool.Drv" Alias "OpenPrinterW" (ByVal src As String, ByRef hPrinter As IntPtr, ByVal pd As IntPtr) As Boolean
 
-    Public Declare Unicode Function EnumJobs Lib "winspool.Drv" Alias "EnumJobsA" (ByVal hPrinter As Integer, ByVal FirstJob As Integer, ByVal NoJobs As Integer, ByVal Level As Integer, ByRef pJob As IntPtr, ByVal cdBuf As Integer, ByRef pcbNeeded As Integer, ByRef pcReturned As Integer) As Integer
+    Public Declare Unicode Function EnumJobs Lib "winspool.Drv" Alias "EnumJobsW" (ByVal hPrinter As IntPtr, ByVal FirstJob As Integer, ByVal NoJobs As Integer, ByVal Level As Integer, ByVal pJob As IntPtr, ByVal cdBuf As Integer, ByRef pcbNeeded As Integer, ByRef pcReturned As Integer) As Integer
 
     Public Declare Unicode Function ClosePrinter Lib "winspool.Drv" (ByVal hPrinter As IntPtr) As Boolean
 
@@ -177,8 +177,7 @@ Module Module1
 
             ' 末端まで読み込み
             While Not parser.EndOfData
-                ' A malformed line throws. The message is shown, and the lines read before it are
-                ' still returned.
+                ' A malformed line throws. The message is shown, and no lines are returned.
                 fields = parser.ReadFields()
                 ' add field value to arraylist class
                 aryList.Add(fields)
@@ -186,6 +185,7 @@ Module Module1
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "readCSVFile()")
+            aryList.Clear()
         Finally
             If Not parser Is Nothing Then
                 parser.Close()

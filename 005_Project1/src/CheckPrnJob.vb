@@ -9,7 +9,7 @@ Module PrnJob
         If Not OpenPrinter(printerName, hPrinter, IntPtr.Zero) Then Return False
         Try
             ' With no buffer the call only reports the bytes the queued jobs need: none, no job.
-            EnumJobs(hPrinter.ToInt32(), 0, 255, 1, IntPtr.Zero, 0, needed, returned)
+            EnumJobs(hPrinter, 0, 255, 1, IntPtr.Zero, 0, needed, returned)
         Finally
             ClosePrinter(hPrinter)
         End Try

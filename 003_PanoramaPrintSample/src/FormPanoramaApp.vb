@@ -127,7 +127,11 @@ Public Class FormPanoramaApp
             Else
                 Me.ComboBox_HighDensity.SelectedIndex = 0
             End If
-            Me.ComboBox_OverCoat.SelectedIndex = skey1.GetValue("OverCoat")
+            If CInt(skey1.GetValue("OverCoat")) < Me.ComboBox_OverCoat.Items.Count Then
+                Me.ComboBox_OverCoat.SelectedIndex = skey1.GetValue("OverCoat")
+            Else
+                Me.ComboBox_OverCoat.SelectedIndex = 0
+            End If
         Catch ex As Exception
             If DlgPortSelecter.PrinterName.Contains(CommonDef.PRNTER_NAME_DS820) Then
                 Me.TextBox_ICCTblFilename.Text = GetICCTableName(sPrintCtrl.GetMediaClassString(), False)
@@ -650,10 +654,10 @@ Public Class FormPanoramaApp
         xScale = bmp.HorizontalResolution
         yScale = bmp.VerticalResolution
         ' Only images above the limit on either axis are scaled, and only downward. The ratio is
-        ' taken from the horizontal resolution alone.
+        ' taken from the higher of the two resolutions.
         If ((xScale > RESOLUTION_LIMIT) Or (yScale > RESOLUTION_LIMIT)) Then
             'スケール変更
-            nwidth = (RESOLUTION_LIMIT / xScale) * bmp.Width
+            nwidth = (RESOLUTION_LIMIT / Math.Max(xScale, yScale)) * bmp.Width
             ' The new width is rounded down to a multiple of 4, and the height follows from that
             ' width to keep the aspect ratio. Example: at 1200 dpi with 4002×3000, the width
             ' becomes 600/1200 × 4002 = 2001 → 2000, and the height becomes 2000/4002 × 3000 ≈
@@ -677,7 +681,7 @@ Public Class FormPanoramaApp
 
     'イメージファイルの読込
     Private Sub LoadSourceFile()
-        Dim bmpLoad As Bitmap
+        Dim bmpLoad As Bitmap = Nothing
         Dim bmpClip As Rectangle
         Try
             'イメージをロード
@@ -706,6 +710,7 @@ Public Class FormPanoramaApp
             AdjustResolution(Me.sBmpSrc)
         Catch ex As Exception
             MessageBox.Show("Image file read failure." & ex.ToString(), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If Not bmpLoad Is Nothing Then bmpLoad.Dispose()
             If Not Me.sBmpSrc Is Nothing Then
                 Me.sBmpSrc.Dispose()
                 Me.sBmpSrc = Nothing
@@ -855,7 +860,7 @@ Public Class FormPanoramaApp
                 If Not WaitingForReceiveBuffer() Then Exit For
 
                 bSuccess = sPrintCtrl.SetPanoramaSetting(blstart, Numeric_OverlapWidth)
-                If (Not bSuccess) Then Exit For
+                If (Not bSuccess) Then Return False
                 sPrintCtrl.DoPrint(Me.sBmpPanoramaTbl(cnt), False)
             Next
         End If

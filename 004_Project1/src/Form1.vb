@@ -154,6 +154,7 @@ Friend Class Form1
         Dim fnt As New Font("Arial", 36)
         '印刷するテキストを描画
         e.Graphics.DrawString("TEST PRINT", fnt, Brushes.Black, 150, 80)
+        fnt.Dispose()
     End Sub
 
 End Class

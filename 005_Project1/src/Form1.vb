@@ -207,6 +207,7 @@ Friend Class Form1
         Try
             pd.Print()
         Catch ex As Exception
+            ButtonPrint.Enabled = True
             MessageBox.Show(ex.Message)
         End Try
 

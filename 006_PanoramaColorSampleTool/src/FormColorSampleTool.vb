@@ -107,6 +107,7 @@ Public Class FormColorSampleTool
         regkey.SetValue("Image2DutyY", Convert.ToInt32(Me.Numeric_Img2Y.Value * 1000))
         regkey.SetValue("Image2DutyM", Convert.ToInt32(Me.Numeric_Img2M.Value * 1000))
         regkey.SetValue("Image2DutyC", Convert.ToInt32(Me.Numeric_Img2C.Value * 1000))
+        regkey.Close()
 
     End Sub
     Private Sub LoadReg()
@@ -175,6 +176,7 @@ Public Class FormColorSampleTool
 
         ' Scale is not stored in the registry and always starts at 600.
         Me.Numeric_Scale.Value = 600
+        regkey.Close()
     End Sub
     Private Sub PortSettingRToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortSettingRToolStripMenuItem.Click
 
@@ -442,12 +444,11 @@ Public Class FormColorSampleTool
         ' this print sequence be started again.
         Me.Button_ProcAndPrint.Enabled = False
 
-        ' The wait below still runs when the settings call returned False.
+        ' The wait below runs only when the settings call returned True.
         If bRet Then
             sPrintCtrl.DoPrint(Nothing, False)
+            WaitingStatusTransition()
         End If
-
-        WaitingStatusTransition()
 
         Me.Button_ProcAndPrint.Enabled = True
 
@@ -664,6 +665,11 @@ Public Class FormColorSampleTool
             ' Cloning into a new 32bpp bitmap and then disposing the bitmap from FromFile releases
             ' the lock that FromFile keeps on the image file, so the file can be replaced while
             ' the tool runs.
+            If sBmpSrc IsNot Nothing Then
+                sBmpSrc.Dispose()
+                sBmpSrc = Nothing
+                Me.PictureBox_SrcImg.Image = Nothing
+            End If
             sBmpSrc = bmpRead.Clone(rect, System.Drawing.Imaging.PixelFormat.Format32bppRgb)
             ' Portrait images are turned so the source is landscape, matching the sample size
             ' where width is larger than height (for example 2436 x 1844).
@@ -745,6 +751,7 @@ Public Class FormColorSampleTool
 
         param.srcWidth = CUInt(dst.Width)
         param.srcHeight = CUInt(dst.Height)
+        dst.Dispose()
         param.dutyY = Convert.ToDouble(Me.Numeric_Img1Y.Value)
         param.dutyM = Convert.ToDouble(Me.Numeric_Img1M.Value)
         param.dutyC = Convert.ToDouble(Me.Numeric_Img1C.Value)

@@ -468,7 +468,9 @@ RepeatEnd:
         End If
 
         ' Log Info Query
-        Log_QueryInfo(info)
+        If Log_QueryInfo(info) = False Then
+            GoTo errExit
+        End If
         ' The info block is written before polling starts, so it always precedes the timestamped
         ' record rows in the file.
         csvMonLogFile.WriteLogInfo(info, 1)
@@ -485,6 +487,7 @@ RepeatEnd:
         Return True
 
 errExit:
+        csvMonLogFile.Close()
         Button_MonStart.Enabled = True
         Button_MonStop.Enabled = False
         Button_MonitorConf.Enabled = True

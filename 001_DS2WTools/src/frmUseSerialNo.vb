@@ -93,11 +93,11 @@ Friend Class frmUseSerialNo
         Dim retdata() As String
         Dim wdata() As String
         Dim i, cnt As Integer
-        Dim pbuf As String = ""     ' port
+        Dim serialBuf As String = ""     ' iSerial
         Dim vbuf As String = ""     ' vender
         Dim iStart As Integer
         Dim tempbuf As String
-        Dim usbvender As String = ""
+        Dim usbProduct As String = ""
 
         cnt = 0
         Label_ISerial.Text = ""
@@ -121,15 +121,15 @@ Friend Class frmUseSerialNo
                             ' A third part with four or more &-fields is treated as having no
                             ' device serial.
                             If wdata.Length >= 4 Then          ' root hub ??
-                                pbuf = "No iSerial number..."
+                                serialBuf = "No iSerial number..."
                             Else
-                                pbuf = retdata(2)
-                                pbuf = Replace(pbuf, """", "")
+                                serialBuf = retdata(2)
+                                serialBuf = Replace(serialBuf, """", "")
                             End If
                             ' Drops the four-character prefix, e.g. "VID_1343" gives "1343";
-                            ' usbvender gets the product ID the same way.
+                            ' usbProduct gets the product ID the same way.
                             vbuf = Mid(sUSBProductTbl(i, 0), 5, sUSBProductTbl(i, 0).Length - 4)
-                            usbvender = Mid(sUSBProductTbl(i, 1), 5, sUSBProductTbl(i, 1).Length - 4)
+                            usbProduct = Mid(sUSBProductTbl(i, 1), 5, sUSBProductTbl(i, 1).Length - 4)
                             cnt = 1         ' set found
                         End If
                     Next
@@ -138,25 +138,25 @@ Friend Class frmUseSerialNo
             Else
                 retdata(2) = Replace(retdata(2), """", "")
                 wdata = Split(retdata(2), "&")
-                ' Only a port match keeps pbuf and ends the search; otherwise the match is dropped
+                ' Only a port match keeps serialBuf and ends the search; otherwise the match is dropped
                 ' and scanning resumes.
                 If wdata.Length >= 4 AndAlso StrComp(wdata(3), PrinterPortName, CompareMethod.Text) = 0 Then
                     Exit For
                 Else
-                    pbuf = ""
+                    serialBuf = ""
                     cnt = 0
                 End If
             End If
         Next objItem
 
-        If pbuf.Length = 0 Then
+        If serialBuf.Length = 0 Then
             Label_ISerial.Text = " Not found target printer."
             Label_VenderID.Text = ""
             Label_ProductID.Text = ""
         Else
-            Label_ISerial.Text = pbuf
+            Label_ISerial.Text = serialBuf
             Label_VenderID.Text = vbuf
-            Label_ProductID.Text = usbvender
+            Label_ProductID.Text = usbProduct
         End If
         objWMIService = Nothing
         objItems = Nothing

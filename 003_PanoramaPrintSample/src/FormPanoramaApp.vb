@@ -820,7 +820,7 @@ Public Class FormPanoramaApp
         Dim res As Integer
 
         If TextBox_ICCTblFilename.Text.Length > 0 Then
-            icctable = CStr(TextBox_ICCTblFilename.Text)
+            icctable = TextBox_ICCTblFilename.Text
         Else
             icctable = Nothing
         End If

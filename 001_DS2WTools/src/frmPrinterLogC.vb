@@ -72,7 +72,7 @@ Public Class frmPrinterLogC
         Dim dataFile As New CSVFileIO
         Dim monLogData As CX2WProtocol.LogRecordStruct
         Dim frmProg As New frmProgress
-        Dim buf(512) As Byte
+        Dim buf(BUFFER_SIZE) As Byte
         Dim recCount As Integer
         Dim i As Integer
         Dim msg As String

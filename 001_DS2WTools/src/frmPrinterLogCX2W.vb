@@ -650,7 +650,6 @@ ErtyLabel:
         Return True
 
 ErrorLabal:
-        csvMonLogFile.Close()
         Button_MonStart.Enabled = True
         Button_MonStop.Enabled = False
         Button_MonitorConf.Enabled = True

@@ -487,7 +487,6 @@ RepeatEnd:
         Return True
 
 errExit:
-        csvMonLogFile.Close()
         Button_MonStart.Enabled = True
         Button_MonStop.Enabled = False
         Button_MonitorConf.Enabled = True

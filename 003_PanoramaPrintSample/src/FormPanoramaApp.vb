@@ -127,8 +127,9 @@ Public Class FormPanoramaApp
             Else
                 Me.ComboBox_HighDensity.SelectedIndex = 0
             End If
-            If CInt(skey1.GetValue("OverCoat")) < Me.ComboBox_OverCoat.Items.Count Then
-                Me.ComboBox_OverCoat.SelectedIndex = skey1.GetValue("OverCoat")
+            Dim overCoat As Integer = CInt(skey1.GetValue("OverCoat"))
+            If overCoat < Me.ComboBox_OverCoat.Items.Count Then
+                Me.ComboBox_OverCoat.SelectedIndex = overCoat
             Else
                 Me.ComboBox_OverCoat.SelectedIndex = 0
             End If

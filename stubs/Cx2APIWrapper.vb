@@ -28,9 +28,9 @@ Public MustInherit Class ClassForPrinterCommon
         Return DS820Stat.GetFreeBuffer(h)
     End Function
 
-    ''' <summary>The printer's temperature (°C) and humidity (%RH) sensors; False on a bad handle.</summary>
+    ''' <summary>The printer's temperature (°C) and humidity (%RH) sensors; False on a bad handle or with no reading (NaN).</summary>
     Public Function GetEnvironment(ByVal h As Integer, ByRef temperature As Single, ByRef humidity As Single) As Boolean
-        If Not SimulatedPrinter.Valid(h) Then Return False
+        If Not SimulatedPrinter.Valid(h) OrElse Single.IsNaN(SimulatedPrinter.Temperature) Then Return False
         temperature = SimulatedPrinter.Temperature
         humidity = SimulatedPrinter.Humidity
         Return True

@@ -793,13 +793,12 @@ Public Class FormPanoramaApp
                 ' their text.
                 UpdateSensorInfomation()
                 Try
-                    ' When the sensor read fails, the labels hold "--", CDbl throws, and the
-                    ' message for code -7 is shown.
+                    ' When the sensor read fails, the labels hold "--", CDbl throws, and -7 is
+                    ' returned: the caller shows its message and prints nothing.
                     temp = CDbl(Me.Label_CorrSensTempVal.Text)
                     humid = CDbl(Me.Label_CorrSensHumidVal.Text)
                 Catch ex As Exception
-                    ErrorMessageOut(-7)
-                    Return 0
+                    Return -7
                 End Try
             Else
                 temp = CDbl(Me.Numeric_CorrImmTempVal.Value)

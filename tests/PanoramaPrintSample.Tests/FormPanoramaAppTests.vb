@@ -123,11 +123,24 @@ Public Class FormPanoramaAppTests
     End Sub
 
     <Fact>
-    Public Sub MissingParameterFileGivesItsMessage()
+    Public Sub MissingParameterFileOrSensorGivesItsMessage()
+        Dim lut As String = form.TextBox_LUTFilename.Text
         form.TextBox_LUTFilename.Text = "..\..\ParameterFiles\NoSuchLUT.csv"
         Dim before As String() = SpoolJobs()
         form.Button_ProcAndPrint.PerformClick()
         Assert.Equal("Failed in panorama image process. " & vbCrLf & "<< Invalid Look-Up Table file name or path. >>", answerer.Messages.Single())
+        Assert.Empty(SpoolJobs().Except(before))
+
+        ' No sensor reading: the correction is not made, and nothing is printed.
+        form.TextBox_LUTFilename.Text = lut
+        answerer.Messages.Clear()
+        SimulatedPrinter.Temperature = Single.NaN
+        Try
+            form.Button_ProcAndPrint.PerformClick()
+        Finally
+            SimulatedPrinter.Temperature = 25
+        End Try
+        Assert.Equal("Failed in panorama image process. " & vbCrLf & "<< Internal error. >>", answerer.Messages.Single())
         Assert.Empty(SpoolJobs().Except(before))
     End Sub
 End Class

@@ -530,7 +530,10 @@ Public Module Module2
         w.Text(SimulatedPrinter.MediaLotNo, 16)
         w.Put(SimulatedPrinter.InitialMediaCount, 4)
         w.Put(SimulatedPrinter.CounterL - If(current, 0, recordNo * 10), 4)
-        w.Skip(4 + 1 + 1 + 2 + 12)
+        ' Ribbon diameter and levels, then the paper roll's diameter level (2).
+        w.Skip(4 + 1 + 1)
+        w.Put(2, 2)
+        w.Skip(12)
         ' Sensor counts: head and media temperature, humidity, head voltage.
         w.Put(512, 2) : w.Put(512, 2) : w.Put(481, 2) : w.Put(818, 2)
         w.Skip(2 * 12 + 6)
@@ -542,6 +545,10 @@ Public Module Module2
         w.Put(SimulatedPrinter.CounterL, 4)
         w.Skip(4 * 3 + 2 * 2)
         w.Put(SimulatedPrinter.CutterMode, 4)
+        ' Cutter values, overcoat, panorama, print time and the main and ribbon motors, then the
+        ' paper winding motor's control status (1).
+        w.Skip(2 * 16 + 4 + 2 * 2 + 6 + 2 + 2 * 4)
+        w.Put(1, 2)
         Return w.Finish()
     End Function
 End Module

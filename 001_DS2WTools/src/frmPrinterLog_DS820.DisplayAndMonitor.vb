@@ -199,7 +199,7 @@ Partial Public Class frmPrinterLog_DS820
         Me.Label_MainMotorCurrent.Text = record.mainMotorCurrent.ToString()
         Me.Label_CtrlStatusRibbonForwardMotor.Text = record.ribonMotorCtrlFwd.ToString()
         Me.Label_CtrlStatusRibbonRewindMotor.Text = record.ribonMotorCtrlRwd.ToString()
-        Me.Label_CtrlStatusPaperWindingMotor.Text = record.paperDiameterLv.ToString()
+        Me.Label_CtrlStatusPaperWindingMotor.Text = record.paperMotorCtrl.ToString()
         Me.Label_MotorDutyPaperWinding.Text = record.paperMotorDuty.ToString()
         Me.Label_CtrlStatusHeadMotor.Text = record.headMotorCtrl.ToString()
         Me.Label_CtrlStatusCutterMotor.Text = record.cutterMotorCtrl.ToString()

@@ -203,6 +203,15 @@ Public Class MaintenanceTests
     End Sub
 
     <Fact>
+    Public Sub DeveloperLogShowsPaperRollAndWindingMotor()
+        main.mnuDevToolDevloperLogCX2W.PerformClick()
+        Dim log As frmPrinterLog_DS820 = Forms.frmPrinterLog_DS820
+        log.Button_GetLatestLog.PerformClick()
+        Assert.Equal("2", log.Label_PaperDiameterLevel.Text)
+        Assert.Equal("1", log.Label_CtrlStatusPaperWindingMotor.Text)
+    End Sub
+
+    <Fact>
     Public Sub SensorMonitorShowsReadings()
         main.mnuOptionSensorMonitor.PerformClick()
         Dim monitor As frmSensorMonitorC = Forms.frmSensorMonitorC

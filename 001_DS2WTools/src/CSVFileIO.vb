@@ -69,12 +69,20 @@ Public Class CSVFileIO
     End Function
 
     ''' <summary>
-    ''' After this, writes are silently dropped until a file is opened again.
+    ''' After this, writes are silently dropped (length -1) until a file is opened again.
     ''' </summary>
     Public Sub Close()
+        On Error GoTo L0
+
         If Me.csvWriter IsNot Nothing Then
             Me.csvWriter.Close()
         End If
+        Me.bOpend = False
+        Return
+L0:
+        ' The last lines could not be written; the file is closed all the same. A write that
+        ' failed before has shown the error already.
+        If Me.bOpend Then ShowErrorInifo()
         Me.bOpend = False
     End Sub
 
@@ -94,7 +102,7 @@ Public Class CSVFileIO
         End If
 
         text = PREFIX1 + logData.ContentsString(dwLogType)
-        Me._Write(text)
+        If Not Me._Write(text) Then Return -1
 
         ' The count covers only the data line, without the header or the line ending.
         Return text.Length
@@ -120,7 +128,7 @@ L0:
         End If
 
         text = PREFIX2 + recData.ContentsString(dwLogType)
-        Me._Write(text)
+        If Not Me._Write(text) Then Return -1
 
         Return text.Length
     End Function
@@ -144,7 +152,7 @@ L0:
         ' For example, 1500 ms is written as "1.500".
         Dim sec As Double = elapseMsec / 1000.0
         text = PREFIX2 + sec.ToString("0.000") + "," + recData.ContentsString(dwLogType)
-        Me._Write(text)
+        If Not Me._Write(text) Then Return -1
 
         Return text.Length
     End Function
@@ -164,7 +172,7 @@ L0:
         End If
 
         text = PREFIX2 + recData.ContentsStringShrink(dwLogType)
-        Me._Write(text)
+        If Not Me._Write(text) Then Return -1
 
         Return text.Length
     End Function
@@ -196,21 +204,24 @@ L0:
         ShowErrorInifo()
     End Function
 
-    Private Sub _Write(ByRef strData As String)
+    Private Function _Write(ByRef strData As String) As Boolean
         On Error GoTo L0
 
         If Me.bOpend = False Then
-            Return
+            Return False
         End If
 
         Me.csvWriter.WriteLine(strData)
-        Return
+        Return True
 L0:
+        ' A failed write leaves the file as closed, so its error is shown once and the lines
+        ' after it are dropped.
+        Me.bOpend = False
         ShowErrorInifo()
-    End Sub
+    End Function
 
     Private Sub ShowErrorInifo()
-
+        MsgBox(Err.Description)
     End Sub
 
 End Class

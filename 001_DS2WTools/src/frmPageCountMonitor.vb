@@ -77,6 +77,11 @@ Public Class frmPageCountMonitor
 
     End Sub
 
+    Private Sub frmPageCountMonitor_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' A run's CSV file is closed with the window, as Stop closes it.
+        Call CloseCsvFile()
+    End Sub
+
     ' カウンタ情報の取込
     Private Sub Timer_Monitor_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Monitor.Tick
         Dim rec As PageInfoRec

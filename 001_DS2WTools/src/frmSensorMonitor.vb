@@ -174,12 +174,13 @@ Friend Class frmSensorMonitor
 	''' <param name="eventArgs"></param>
 	''' <remarks></remarks>
 	Private Sub frmSensorMonitor_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-		' Stopping the timer is the only action here; Cancel is written back unchanged, so closing
-		' proceeds.
+		' The timer is stopped and a run's CSV file closed; Cancel is written back unchanged, so
+		' closing proceeds.
 		Dim Cancel As Boolean = eventArgs.Cancel
 		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
 		'キャンセルビットを立てると、終了操作が中断されます。
 		Timer_Sampling.Enabled = False
+		CloseCsvFile()
 		eventArgs.Cancel = Cancel
 	End Sub
 	

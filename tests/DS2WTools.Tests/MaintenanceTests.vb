@@ -212,6 +212,31 @@ Public Class MaintenanceTests
     End Sub
 
     <Fact>
+    Public Sub PageCountLogClosedWithTheWindowAndFullDiskShown()
+        Dim pageCsv As String = Path.Combine(folder, "pages.csv")
+        main.mnuDevToolPageCountMonitor.PerformClick()
+        Dim pages As frmPageCountMonitor = Forms.frmPageCountMonitor
+        pages.CheckBox_SaveCSV.Checked = True
+        pages.TextBox_Filename.Text = pageCsv
+        pages.Button_Start.PerformClick()
+        Assert.True(PumpUntil(Function() pages.TextBox_Filename.Text.EndsWith("\pages.csv")))
+        pages.Close()
+        Assert.StartsWith("LapTime[msec],Status,", File.ReadAllText(pageCsv))
+
+        ' A full disk: the failed write is shown once, and Stop closes the log.
+        main.mnuDevToolPageCountMonitor.PerformClick()
+        pages = Forms.frmPageCountMonitor
+        pages.CheckBox_SaveCSV.Checked = True
+        pages.TextBox_Filename.Text = "/dev/full"
+        pages.TrackBar_SamplingHz.Value = 1
+        pages.Button_Start.PerformClick()
+        Assert.True(PumpUntil(Function() answerer.Messages.Count > 0))
+        pages.Button_Stop.PerformClick()
+        Assert.StartsWith("Disk full.", answerer.Messages.Single())
+        pages.Close()
+    End Sub
+
+    <Fact>
     Public Sub SensorMonitorShowsReadings()
         main.mnuOptionSensorMonitor.PerformClick()
         Dim monitor As frmSensorMonitorC = Forms.frmSensorMonitorC

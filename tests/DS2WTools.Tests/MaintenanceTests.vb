@@ -213,23 +213,24 @@ Public Class MaintenanceTests
 
     <Fact>
     Public Sub PageCountLogClosedWithTheWindowAndFullDiskShown()
+        Dim startLog As Func(Of String, frmPageCountMonitor) =
+            Function(file As String)
+                main.mnuDevToolPageCountMonitor.PerformClick()
+                Dim monitor As frmPageCountMonitor = Forms.frmPageCountMonitor
+                monitor.CheckBox_SaveCSV.Checked = True
+                monitor.TextBox_Filename.Text = file
+                monitor.TrackBar_SamplingHz.Value = 1
+                monitor.Button_Start.PerformClick()
+                Return monitor
+            End Function
         Dim pageCsv As String = Path.Combine(folder, "pages.csv")
-        main.mnuDevToolPageCountMonitor.PerformClick()
-        Dim pages As frmPageCountMonitor = Forms.frmPageCountMonitor
-        pages.CheckBox_SaveCSV.Checked = True
-        pages.TextBox_Filename.Text = pageCsv
-        pages.Button_Start.PerformClick()
+        Dim pages As frmPageCountMonitor = startLog(pageCsv)
         Assert.True(PumpUntil(Function() pages.TextBox_Filename.Text.EndsWith("\pages.csv")))
         pages.Close()
         Assert.StartsWith("LapTime[msec],Status,", File.ReadAllText(pageCsv))
 
         ' A full disk: the failed write is shown once, and Stop closes the log.
-        main.mnuDevToolPageCountMonitor.PerformClick()
-        pages = Forms.frmPageCountMonitor
-        pages.CheckBox_SaveCSV.Checked = True
-        pages.TextBox_Filename.Text = "/dev/full"
-        pages.TrackBar_SamplingHz.Value = 1
-        pages.Button_Start.PerformClick()
+        pages = startLog("/dev/full")
         Assert.True(PumpUntil(Function() answerer.Messages.Count > 0))
         pages.Button_Stop.PerformClick()
         Assert.StartsWith("Disk full.", answerer.Messages.Single())
